@@ -1,4 +1,5 @@
 ' Bare class that keeps the build whole until its issue writes the form.
 Public Class KitchEn
     Inherits Form
+    Friend Button1 As Button
 End Class

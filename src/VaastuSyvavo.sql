@@ -28,6 +28,8 @@ INSERT INTO AboutVaastuH (ID, Intro, Abt) VALUES
 यह मार्गदर्शिका वास्तु और फेंग-शुई के नियम कमरे-दर-कमरे समझाती है, आपके घर का मूल्यांकन करती है और जहाँ कमरा नियमों के अनुसार न हो वहाँ उपाय बताती है।', 'वास्तु सिवावो'),
 (38, 'वास्तु सिवावो', 'वास्तु और फेंग-शुई मार्गदर्शन');
 
+-- The other guidance pages' rows.
+
 -- R_HE: the remedy report, one row for each evaluation slot (slot k is ID k + 1).
 INSERT INTO R_HE (ID, HData, EData, Stts, AbtE, AbtH, RH, RE) VALUES
 (1, '', '', 0, 'Main Gate', 'मुख्य द्वार', '', ''),
@@ -48,3 +50,7 @@ INSERT INTO R_HE (ID, HData, EData, Stts, AbtE, AbtH, RH, RE) VALUES
 (16, '', '', 0, 'Toilet 2', 'शौचालय 2', '', ''),
 (17, '', '', 0, 'Toilet 3', 'शौचालय 3', '', ''),
 (18, '', '', 0, 'Toilet 4', 'शौचालय 4', '', '');
+
+-- DrP, Rmdy, RmdyH and OtrRmdy: the evaluation's scores and remedies.
+
+-- W_H and Clr: the layouts' stock plots and colours.
