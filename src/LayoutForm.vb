@@ -1,4 +1,5 @@
-' Bare class that keeps the build whole until its issue writes the form.
+''' <summary>
+''' A plain form; MDIParent2.cls2 closes it with the other pages on New.
+''' </summary>
 Public Class LayoutForm
-    Inherits Form
 End Class

@@ -9,16 +9,15 @@ Public Class MDIParent2
 
 
     ''' <summary>
-    ''' Closes every MDI child except the Introduction page. The match is on the caption text, so
+    ''' Closes every open page except the Introduction page. The match is on the caption text, so
     ''' changing that form's Text would let it close too.
     ''' </summary>
     Private Sub CloseAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseAllToolStripMenuItem.Click
 
         ' Close all child forms of the parent.
         Dim ChildForm As Form
-        ' Only forms registered as MDI children are visited. Pages opened with Show(Me) are owned
-        ' forms and are not in this list.
-        For Each ChildForm In Me.MdiChildren
+        ' Pages are opened with Show(Me), so they are this window's owned forms, not MDI children.
+        For Each ChildForm In Me.OwnedForms
             If ChildForm.Text = "Introduction" Then
 
             Else

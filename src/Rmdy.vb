@@ -1,5 +1,9 @@
-' Bare class that keeps the build whole until its issue writes the form.
+''' <summary>
+''' The remedy box. Evalution sets txtRmdy's text (and the Hindi font) before ShowDialog.
+''' </summary>
 Public Class Rmdy
-    Inherits Form
-    Friend txtRmdy As TextBox
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
 End Class
