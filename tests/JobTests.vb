@@ -1,4 +1,4 @@
-''' <summary>The jobs that no other issue's tests cover: New, the numerology check and About.</summary>
+''' <summary>The jobs that no other issue's tests cover: New, a paged page, the numerology check and About.</summary>
 Public Class JobTests
     Implements IDisposable
 
@@ -17,6 +17,21 @@ Public Class JobTests
         Assert.Equal("", Program.Forms.MDIParent2.lCnfrm.Text)
         Assert.Equal("Hindi", Program.Forms.MDIParent2.lbllng.Text)
         Assert.StartsWith("वास्तु शास्त्र", Program.Forms.Introduction.RichTextBox1.Text)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Sub PagedPageTurnsToTheNextRowAndBack()
+        Start()
+        Program.Forms.MDIParent2.ToolStripMenuItem10.PerformClick()
+        Dim page = Program.Forms.Shps
+        Assert.StartsWith("Square and rectangular shapes", page.txt1.Text)
+        page.BtnNxt.PerformClick()
+        Assert.StartsWith("An extension in the north-east", page.txt1.Text)
+        Assert.True(page.BtnPrv.Enabled)
+        page.BtnPrv.PerformClick()
+        Assert.StartsWith("Square and rectangular shapes", page.txt1.Text)
+        Assert.False(page.BtnPrv.Enabled)
         Assert.Empty(Messages)
     End Sub
 

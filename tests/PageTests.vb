@@ -1,5 +1,5 @@
 ''' <summary>
-''' The guidance pages, the language dialog, Close All and Change Footer, each run from the menus
+''' The guidance pages, Close All and Change Footer, each run from the menus
 ''' as a user runs them.
 ''' </summary>
 Public Class PageTests
@@ -25,19 +25,6 @@ Public Class PageTests
         Start("Hindi")
         Program.Forms.MDIParent2.ToolStripMenuItem30.PerformClick()
         Assert.StartsWith("मुख्य द्वार घर का मुख है", Program.Forms.Main_dr.RichTextBox1.Text)
-        Assert.Empty(Messages)
-    End Sub
-
-    <Fact>
-    Sub NewAsksTheLanguageAgainAndThePagesFollowIt()
-        Start()
-        Answer(Of Lng)(Sub(f)
-                           f.ComboBox1.Text = "Hindi"
-                           f.btnOk.PerformClick()
-                       End Sub)
-        Program.Forms.MDIParent2.ToolStripMenuItem1.PerformClick()
-        Assert.Equal("Hindi", Program.Forms.MDIParent2.lbllng.Text)
-        Assert.StartsWith("वास्तु शास्त्र", Program.Forms.Introduction.RichTextBox1.Text)
         Assert.Empty(Messages)
     End Sub
 
