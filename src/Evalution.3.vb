@@ -1,6 +1,34 @@
 Partial Public Class Evalution
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' The kitchen and kitchen 2 links open the same kitchen page.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click, btnk2.Click
+        Try
+            KitchEn.Close()
+            KitchEn.Show(Me)
+            KitchEn.Button1.Visible = True
+            KitchEn.BringToFront()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The four bed room links open the same bed room page.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click, btnb3.Click, btnb2.Click, btnb1.Click
+        Try
+            BedRoom.Close()
+            BedRoom.Show(Me)
+            BedRoom.Button1.Visible = True
+            BedRoom.BringToFront()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Try
             ' Closing first disposes the default instance. The next reference creates a fresh

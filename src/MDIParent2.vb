@@ -712,8 +712,8 @@ Public Class MDIParent2
     End Sub
 
     ''' <summary>
-    ''' Reuses Evalution when visible and rebuilds it otherwise. It then raises Evalution2, not
-    ''' Evalution.
+    ''' Reuses Evalution when visible and rebuilds it otherwise. It then shows Evalution2 as
+    ''' Evalution's Button22 does and raises it, not Evalution.
     ''' </summary>
     Private Sub ToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem18.Click
         Try
@@ -724,6 +724,7 @@ Public Class MDIParent2
                 Evalution.Close()
                 Evalution.Show(Me)
             End If
+            If Not Evalution2.Visible Then Evalution2.Show(Evalution)
             Evalution2.BringToFront()
         Catch ex As Exception
             MsgBox(ex.Message)

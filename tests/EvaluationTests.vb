@@ -1,0 +1,150 @@
+Imports System.IO
+Imports System.Reflection
+
+Public Class EvaluationTests
+    Implements IDisposable
+
+    ''' <summary>Opens Evaluation Of Your House as its menu item does.</summary>
+    Private Function Open(Optional ByVal language As String = "English") As Evalution
+        Start(language)
+        Program.Forms.MDIParent2.MarkingOfYourHouseToolStripMenuItem.PerformClick()
+        Return Program.Forms.Evalution
+    End Function
+
+    ''' <summary>Clicks a link as a user does: its Click and its LinkClicked.</summary>
+    Private Sub Click(ByVal l As LinkLabel)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, {EventArgs.Empty})
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
+    End Sub
+
+    <Fact>
+    Sub DirectionScoresTheSlotFromDrPAndUpdatesTotalAndRating()
+        Dim f As Evalution = Open()
+        f.txtMainGate.SelectedItem = "East"
+        Assert.Equal("10 Point", f.Tex_mGate.Text)
+        Assert.False(f.Button1.Visible Or f.Button11.Visible)
+        Assert.Equal("100 %", f.TexResult.Text)
+        Assert.Equal("excellent", f.Label12.Text)
+        f.txtKtn.SelectedItem = "North"
+        Assert.Equal("3 Point", f.Tex_kit.Text)
+        Assert.True(f.Button2.Visible And f.Button12.Visible)
+        Assert.Equal("65 %", f.TexResult.Text)
+        Assert.Equal("Good", f.Label12.Text)
+        executereader("select * from R_HE where ID=2")
+        MyReader.Read()
+        Assert.Equal(True, MyReader("Stts"))
+        Assert.StartsWith("Keep a red bulb lit in the south-east", MyReader("EData"))
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Sub ShowScoresEverySlotWithADirectionAndZeroIsNotApplicable()
+        Dim f As Evalution = Open()
+        f.txtKtn2.SelectedItem = "SouthWest"
+        f.txtBdRm.SelectedItem = "SouthWest"
+        f.txtPujaRm.SelectedItem = "South"
+        Assert.Equal("", f.Tex_kit2.Text)
+        f.ButtonShow.PerformClick()
+        Assert.Equal("2 Point", f.Tex_kit2.Text)
+        Assert.True(f.btnk2.Visible And f.btnk22.Visible)
+        Assert.Equal("10 Point", f.Tex_bed.Text)
+        Assert.Equal("N.A.", f.Tex_puja.Text)
+        Assert.False(f.Button6.Visible Or f.Button16.Visible)
+        Assert.Equal("", f.Tex_mGate.Text)
+        ' (2 + 10) of 20: the not applicable puja room is left out of the total.
+        Assert.Equal("60 %", f.TexResult.Text)
+        Assert.Equal(1, execute_scalar("Select count(*) from R_HE where Stts=yes"))
+        Assert.Equal(1, execute_scalar("Select count(*) from R_HE where ID=11 and EData='Not Applicable'"))
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Sub RemedyLinkOpensRmdyWithTheRemedyOfTheRoomAndDirection()
+        Dim f As Evalution = Open()
+        ' This branch's Rmdy is the bare class of issue 3, without its text box.
+        If Program.Forms.Rmdy.txtRmdy Is Nothing Then Program.Forms.Rmdy.txtRmdy = New TextBox
+        Dim shown As String = Nothing
+        Answer(Of Rmdy)(Sub(d)
+                            shown = d.txtRmdy.Text
+                            d.Close()
+                        End Sub)
+        f.txtStrngRm.SelectedItem = "East"
+        f.ButtonShow.PerformClick()
+        Click(f.Button19)
+        Assert.Equal("Keep the safe on the south wall, opening to the north.", shown)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Sub BlankIntroductionItemShowsTheOtherRemedies()
+        Start()
+        Program.Forms.MDIParent2.ToolStripMenuItem18.PerformClick()
+        Assert.True(Program.Forms.Evalution.Visible)
+        Assert.True(Program.Forms.Evalution2.Visible)
+        Assert.StartsWith("1. Keep the centre of the house", Program.Forms.Evalution2.RichTextBox1.Text)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Sub PrintWithoutRemedySaysSoAndWithRemediesShowsAndPrintsTheReport()
+        Dim f As Evalution = Open()
+        f.Button21.PerformClick()
+        Assert.Equal({"There Are No Remedy For Printing !"}, Messages)
+        Messages.Clear()
+
+        Dim rows As New List(Of String)
+        Dim since As Date = Date.Now.AddSeconds(-1)
+        Answer(Of PrntE)(Sub(p)
+                             For Each rw As DataGridViewRow In p.DataGridView1.Rows
+                                 rows.Add(rw.Cells(0).Value & " | " & rw.Cells(1).Value)
+                             Next
+                             rows.Add(p.DataGridView2.Rows.Count)
+                             p.Button1.PerformClick()
+                             p.Close()
+                         End Sub)
+        f.txtKtn.SelectedItem = "North"
+        f.CheckBox1.Checked = True
+        f.Button21.PerformClick()
+        Assert.Equal({"Kitchen | Keep a red bulb lit in the south-east and move the stove away from the north wall.", "5"}, rows)
+        Assert.Empty(Messages)
+        Assert.Contains("Kitchen: Keep a red bulb lit", PrintedText(since))
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Sub HindiReportShowsTheHindiRoomAndRemedy()
+        Dim f As Evalution = Open("Hindi")
+        Dim rows As New List(Of String)
+        Answer(Of PrntH)(Sub(p)
+                             For Each rw As DataGridViewRow In p.DataGridView1.Rows
+                                 rows.Add(rw.Cells(0).Value & " | " & rw.Cells(1).Value)
+                             Next
+                             p.Close()
+                         End Sub)
+        f.txtKtn.SelectedItem = "North"
+        f.Button21.PerformClick()
+        Assert.Equal({"रसोई | आग्नेय कोण में लाल बल्ब जलाए रखें और चूल्हे को उत्तर की दीवार से हटाएँ।"}, rows)
+    End Sub
+
+    ''' <summary>The text of the remedy report that the PDF printer wrote after the given time.</summary>
+    Private Function PrintedText(ByVal since As Date) As String
+        Dim dir As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        For i As Integer = 1 To 60
+            Threading.Thread.Sleep(500)
+            If Directory.Exists(dir) Then
+                For Each pdf As String In Directory.GetFiles(dir, "*.pdf")
+                    If File.GetLastWriteTime(pdf) > since Then
+                        Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                        Dim text As String = p.StandardOutput.ReadToEnd()
+                        If text.StartsWith("Remedies For Your House") Then Return text
+                    End If
+                Next
+            End If
+        Next
+        Return ""
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Quit()
+    End Sub
+End Class
