@@ -10,6 +10,8 @@ Partial Class Evalution
             Me.Height = MDIParent2.Size.Height - 80
             Me.Width = MDIParent2.Size.Width - 40
             Me.Location = New Point(MDIParent2.Location.X + 19, MDIParent2.Location.Y + 64)
+            ' A new evaluation starts with no room's remedy marked for the print.
+            executenonquery("Update R_HE set Stts=No")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -11,5 +11,7 @@ Public Class PrntH
         Column3.DataPropertyName = "HData" : Column3.HeaderText = "अन्य उपाय"
         DataGridView1.DefaultCellStyle.Font = New Font("Mangal", 11.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         DataGridView2.DefaultCellStyle.Font = DataGridView1.DefaultCellStyle.Font
+        DataGridView1.RowTemplate.Height = 30
+        DataGridView2.RowTemplate.Height = 30
     End Sub
 End Class

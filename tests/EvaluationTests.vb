@@ -87,7 +87,12 @@ Public Class EvaluationTests
 
     <Fact>
     Sub PrintWithoutRemedySaysSoAndWithRemediesShowsAndPrintsTheReport()
-        Dim f As Evalution = Open()
+        Start()
+        ' A remedy marked by an earlier evaluation is not this one's.
+        executenonquery("Update R_HE set Stts=yes Where ID=5")
+        Program.Forms.MDIParent2.MarkingOfYourHouseToolStripMenuItem.PerformClick()
+        Dim f As Evalution = Program.Forms.Evalution
+        Assert.Equal(0, execute_scalar("Select count(*) from R_HE where Stts=yes"))
         f.Button21.PerformClick()
         Assert.Equal({"There Are No Remedy For Printing !"}, Messages)
         Messages.Clear()
