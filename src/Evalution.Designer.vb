@@ -335,7 +335,6 @@ Partial Class Evalution
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(66, 13)
         Me.Button1.TabIndex = 80
-        Me.Button1.TabStop = True
         Me.Button1.Text = "Know More"
         Me.Button1.Visible = False
         '
@@ -347,7 +346,6 @@ Partial Class Evalution
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(50, 13)
         Me.Button11.TabIndex = 100
-        Me.Button11.TabStop = True
         Me.Button11.Text = "Remedy"
         Me.Button11.Visible = False
         '
@@ -392,7 +390,6 @@ Partial Class Evalution
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(66, 13)
         Me.Button2.TabIndex = 81
-        Me.Button2.TabStop = True
         Me.Button2.Text = "Know More"
         Me.Button2.Visible = False
         '
@@ -404,7 +401,6 @@ Partial Class Evalution
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(50, 13)
         Me.Button12.TabIndex = 101
-        Me.Button12.TabStop = True
         Me.Button12.Text = "Remedy"
         Me.Button12.Visible = False
         '
@@ -449,7 +445,6 @@ Partial Class Evalution
         Me.btnk2.Name = "btnk2"
         Me.btnk2.Size = New System.Drawing.Size(66, 13)
         Me.btnk2.TabIndex = 82
-        Me.btnk2.TabStop = True
         Me.btnk2.Text = "Know More"
         Me.btnk2.Visible = False
         '
@@ -461,7 +456,6 @@ Partial Class Evalution
         Me.btnk22.Name = "btnk22"
         Me.btnk22.Size = New System.Drawing.Size(50, 13)
         Me.btnk22.TabIndex = 102
-        Me.btnk22.TabStop = True
         Me.btnk22.Text = "Remedy"
         Me.btnk22.Visible = False
         '
@@ -506,7 +500,6 @@ Partial Class Evalution
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(66, 13)
         Me.Button3.TabIndex = 83
-        Me.Button3.TabStop = True
         Me.Button3.Text = "Know More"
         Me.Button3.Visible = False
         '
@@ -518,7 +511,6 @@ Partial Class Evalution
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(50, 13)
         Me.Button13.TabIndex = 103
-        Me.Button13.TabStop = True
         Me.Button13.Text = "Remedy"
         Me.Button13.Visible = False
         '
@@ -563,7 +555,6 @@ Partial Class Evalution
         Me.btnb1.Name = "btnb1"
         Me.btnb1.Size = New System.Drawing.Size(66, 13)
         Me.btnb1.TabIndex = 84
-        Me.btnb1.TabStop = True
         Me.btnb1.Text = "Know More"
         Me.btnb1.Visible = False
         '
@@ -575,7 +566,6 @@ Partial Class Evalution
         Me.btnb11.Name = "btnb11"
         Me.btnb11.Size = New System.Drawing.Size(50, 13)
         Me.btnb11.TabIndex = 104
-        Me.btnb11.TabStop = True
         Me.btnb11.Text = "Remedy"
         Me.btnb11.Visible = False
         '
@@ -620,7 +610,6 @@ Partial Class Evalution
         Me.btnb2.Name = "btnb2"
         Me.btnb2.Size = New System.Drawing.Size(66, 13)
         Me.btnb2.TabIndex = 85
-        Me.btnb2.TabStop = True
         Me.btnb2.Text = "Know More"
         Me.btnb2.Visible = False
         '
@@ -632,7 +621,6 @@ Partial Class Evalution
         Me.btnb22.Name = "btnb22"
         Me.btnb22.Size = New System.Drawing.Size(50, 13)
         Me.btnb22.TabIndex = 105
-        Me.btnb22.TabStop = True
         Me.btnb22.Text = "Remedy"
         Me.btnb22.Visible = False
         '
@@ -677,7 +665,6 @@ Partial Class Evalution
         Me.btnb3.Name = "btnb3"
         Me.btnb3.Size = New System.Drawing.Size(66, 13)
         Me.btnb3.TabIndex = 86
-        Me.btnb3.TabStop = True
         Me.btnb3.Text = "Know More"
         Me.btnb3.Visible = False
         '
@@ -689,7 +676,6 @@ Partial Class Evalution
         Me.btnb33.Name = "btnb33"
         Me.btnb33.Size = New System.Drawing.Size(50, 13)
         Me.btnb33.TabIndex = 106
-        Me.btnb33.TabStop = True
         Me.btnb33.Text = "Remedy"
         Me.btnb33.Visible = False
         '
@@ -734,7 +720,6 @@ Partial Class Evalution
         Me.btnChld1.Name = "btnChld1"
         Me.btnChld1.Size = New System.Drawing.Size(66, 13)
         Me.btnChld1.TabIndex = 87
-        Me.btnChld1.TabStop = True
         Me.btnChld1.Text = "Know More"
         Me.btnChld1.Visible = False
         '
@@ -746,7 +731,6 @@ Partial Class Evalution
         Me.btnChld11.Name = "btnChld11"
         Me.btnChld11.Size = New System.Drawing.Size(50, 13)
         Me.btnChld11.TabIndex = 107
-        Me.btnChld11.TabStop = True
         Me.btnChld11.Text = "Remedy"
         Me.btnChld11.Visible = False
         '
@@ -791,7 +775,6 @@ Partial Class Evalution
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(66, 13)
         Me.Button4.TabIndex = 88
-        Me.Button4.TabStop = True
         Me.Button4.Text = "Know More"
         Me.Button4.Visible = False
         '
@@ -803,7 +786,6 @@ Partial Class Evalution
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(50, 13)
         Me.Button14.TabIndex = 108
-        Me.Button14.TabStop = True
         Me.Button14.Text = "Remedy"
         Me.Button14.Visible = False
         '
@@ -848,7 +830,6 @@ Partial Class Evalution
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(66, 13)
         Me.Button5.TabIndex = 89
-        Me.Button5.TabStop = True
         Me.Button5.Text = "Know More"
         Me.Button5.Visible = False
         '
@@ -860,7 +841,6 @@ Partial Class Evalution
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(50, 13)
         Me.Button15.TabIndex = 109
-        Me.Button15.TabStop = True
         Me.Button15.Text = "Remedy"
         Me.Button15.Visible = False
         '
@@ -905,7 +885,6 @@ Partial Class Evalution
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(66, 13)
         Me.Button6.TabIndex = 90
-        Me.Button6.TabStop = True
         Me.Button6.Text = "Know More"
         Me.Button6.Visible = False
         '
@@ -917,7 +896,6 @@ Partial Class Evalution
         Me.Button16.Name = "Button16"
         Me.Button16.Size = New System.Drawing.Size(50, 13)
         Me.Button16.TabIndex = 110
-        Me.Button16.TabStop = True
         Me.Button16.Text = "Remedy"
         Me.Button16.Visible = False
         '
@@ -962,7 +940,6 @@ Partial Class Evalution
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(66, 13)
         Me.Button7.TabIndex = 91
-        Me.Button7.TabStop = True
         Me.Button7.Text = "Know More"
         Me.Button7.Visible = False
         '
@@ -974,7 +951,6 @@ Partial Class Evalution
         Me.Button17.Name = "Button17"
         Me.Button17.Size = New System.Drawing.Size(50, 13)
         Me.Button17.TabIndex = 111
-        Me.Button17.TabStop = True
         Me.Button17.Text = "Remedy"
         Me.Button17.Visible = False
         '
@@ -1019,7 +995,6 @@ Partial Class Evalution
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(66, 13)
         Me.Button8.TabIndex = 92
-        Me.Button8.TabStop = True
         Me.Button8.Text = "Know More"
         Me.Button8.Visible = False
         '
@@ -1031,7 +1006,6 @@ Partial Class Evalution
         Me.Button18.Name = "Button18"
         Me.Button18.Size = New System.Drawing.Size(50, 13)
         Me.Button18.TabIndex = 112
-        Me.Button18.TabStop = True
         Me.Button18.Text = "Remedy"
         Me.Button18.Visible = False
         '
@@ -1076,7 +1050,6 @@ Partial Class Evalution
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(66, 13)
         Me.Button9.TabIndex = 93
-        Me.Button9.TabStop = True
         Me.Button9.Text = "Know More"
         Me.Button9.Visible = False
         '
@@ -1088,7 +1061,6 @@ Partial Class Evalution
         Me.Button19.Name = "Button19"
         Me.Button19.Size = New System.Drawing.Size(50, 13)
         Me.Button19.TabIndex = 113
-        Me.Button19.TabStop = True
         Me.Button19.Text = "Remedy"
         Me.Button19.Visible = False
         '
@@ -1133,7 +1105,6 @@ Partial Class Evalution
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(66, 13)
         Me.Button10.TabIndex = 94
-        Me.Button10.TabStop = True
         Me.Button10.Text = "Know More"
         Me.Button10.Visible = False
         '
@@ -1145,7 +1116,6 @@ Partial Class Evalution
         Me.Button20.Name = "Button20"
         Me.Button20.Size = New System.Drawing.Size(50, 13)
         Me.Button20.TabIndex = 114
-        Me.Button20.TabStop = True
         Me.Button20.Text = "Remedy"
         Me.Button20.Visible = False
         '
@@ -1190,7 +1160,6 @@ Partial Class Evalution
         Me.btnt1.Name = "btnt1"
         Me.btnt1.Size = New System.Drawing.Size(66, 13)
         Me.btnt1.TabIndex = 95
-        Me.btnt1.TabStop = True
         Me.btnt1.Text = "Know More"
         Me.btnt1.Visible = False
         '
@@ -1202,7 +1171,6 @@ Partial Class Evalution
         Me.btnt11.Name = "btnt11"
         Me.btnt11.Size = New System.Drawing.Size(50, 13)
         Me.btnt11.TabIndex = 115
-        Me.btnt11.TabStop = True
         Me.btnt11.Text = "Remedy"
         Me.btnt11.Visible = False
         '
@@ -1247,7 +1215,6 @@ Partial Class Evalution
         Me.btnt2.Name = "btnt2"
         Me.btnt2.Size = New System.Drawing.Size(66, 13)
         Me.btnt2.TabIndex = 96
-        Me.btnt2.TabStop = True
         Me.btnt2.Text = "Know More"
         Me.btnt2.Visible = False
         '
@@ -1259,7 +1226,6 @@ Partial Class Evalution
         Me.btnt22.Name = "btnt22"
         Me.btnt22.Size = New System.Drawing.Size(50, 13)
         Me.btnt22.TabIndex = 116
-        Me.btnt22.TabStop = True
         Me.btnt22.Text = "Remedy"
         Me.btnt22.Visible = False
         '
@@ -1304,7 +1270,6 @@ Partial Class Evalution
         Me.btnt3.Name = "btnt3"
         Me.btnt3.Size = New System.Drawing.Size(66, 13)
         Me.btnt3.TabIndex = 97
-        Me.btnt3.TabStop = True
         Me.btnt3.Text = "Know More"
         Me.btnt3.Visible = False
         '
@@ -1316,7 +1281,6 @@ Partial Class Evalution
         Me.btnt33.Name = "btnt33"
         Me.btnt33.Size = New System.Drawing.Size(50, 13)
         Me.btnt33.TabIndex = 117
-        Me.btnt33.TabStop = True
         Me.btnt33.Text = "Remedy"
         Me.btnt33.Visible = False
         '
