@@ -61,8 +61,6 @@ Public Class EvaluationTests
     <Fact>
     Sub RemedyLinkOpensRmdyWithTheRemedyOfTheRoomAndDirection()
         Dim f As Evalution = Open()
-        ' This branch's Rmdy is the bare class of issue 3, without its text box.
-        If Program.Forms.Rmdy.txtRmdy Is Nothing Then Program.Forms.Rmdy.txtRmdy = New TextBox
         Dim shown As String = Nothing
         Answer(Of Rmdy)(Sub(d)
                             shown = d.txtRmdy.Text
