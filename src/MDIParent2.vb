@@ -348,8 +348,8 @@ Public Class MDIParent2
     Private Sub MainGateFacingEastToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainGateFacingEastToolStripMenuItem.Click
         Try
             ' Customer details gate all eight layout items. lCnfrm empty means not yet confirmed,
-            ' so the modal CusDtl dialog opens and no layout page is shown on this click. Only the
-            ' value "1" opens the page. Any other value makes the click do nothing.
+            ' so the modal CusDtl dialog opens, and its OK opens the page for the code in Label3.
+            ' Only the value "1" opens the page here. Any other value makes the click do nothing.
             If lCnfrm.Text = "" Then
                 ' Set before the dialog opens, because ShowDialog blocks until CusDtl closes.
                 Label3.Text = "1"
@@ -369,9 +369,16 @@ Public Class MDIParent2
 
     Private Sub MainGateFacingSouthEastToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainGateFacingSouthEastToolStripMenuItem.Click
         Try
-            ' Each direction item routes through the east handler. They all share its confirmation
-            ' check and open the page it opens.
-            Call MainGateFacingEastToolStripMenuItem_Click(sender, e)
+            ' As the east item does, with this item's own code for CusDtl and its own page.
+            If lCnfrm.Text = "" Then
+                Label3.Text = "2"
+                CusDtl.ShowDialog()
+            ElseIf lCnfrm.Text = "1" Then
+                Call cls()
+                MDFcngSE.Close()
+                MDFcngSE.Show(Me)
+                MDFcngSE.BringToFront()
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -379,7 +386,15 @@ Public Class MDIParent2
 
     Private Sub MainGateFacingSouthWToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainGateFacingSouthWToolStripMenuItem.Click
         Try
-            Call MainGateFacingEastToolStripMenuItem_Click(sender, e)
+            If lCnfrm.Text = "" Then
+                Label3.Text = "3"
+                CusDtl.ShowDialog()
+            ElseIf lCnfrm.Text = "1" Then
+                Call cls()
+                MDFcngSW.Close()
+                MDFcngSW.Show(Me)
+                MDFcngSW.BringToFront()
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -387,7 +402,15 @@ Public Class MDIParent2
 
     Private Sub MainGateFacingWestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainGateFacingWestToolStripMenuItem.Click
         Try
-            Call MainGateFacingEastToolStripMenuItem_Click(sender, e)
+            If lCnfrm.Text = "" Then
+                Label3.Text = "4"
+                CusDtl.ShowDialog()
+            ElseIf lCnfrm.Text = "1" Then
+                Call cls()
+                MDFcngw.Close()
+                MDFcngw.Show(Me)
+                MDFcngw.BringToFront()
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -395,7 +418,15 @@ Public Class MDIParent2
 
     Private Sub MainGateFacingSouthToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainGateFacingSouthToolStripMenuItem.Click
         Try
-            Call MainGateFacingEastToolStripMenuItem_Click(sender, e)
+            If lCnfrm.Text = "" Then
+                Label3.Text = "5"
+                CusDtl.ShowDialog()
+            ElseIf lCnfrm.Text = "1" Then
+                Call cls()
+                MDFcngS.Close()
+                MDFcngS.Show(Me)
+                MDFcngS.BringToFront()
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -403,7 +434,15 @@ Public Class MDIParent2
 
     Private Sub MainGateFacingNorthWestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainGateFacingNorthWestToolStripMenuItem.Click
         Try
-            Call MainGateFacingEastToolStripMenuItem_Click(sender, e)
+            If lCnfrm.Text = "" Then
+                Label3.Text = "6"
+                CusDtl.ShowDialog()
+            ElseIf lCnfrm.Text = "1" Then
+                Call cls()
+                MDFcngNW.Close()
+                MDFcngNW.Show(Me)
+                MDFcngNW.BringToFront()
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -411,7 +450,15 @@ Public Class MDIParent2
 
     Private Sub MainGateFacingNothEastToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainGateFacingNothEastToolStripMenuItem.Click
         Try
-            Call MainGateFacingEastToolStripMenuItem_Click(sender, e)
+            If lCnfrm.Text = "" Then
+                Label3.Text = "7"
+                CusDtl.ShowDialog()
+            ElseIf lCnfrm.Text = "1" Then
+                Call cls()
+                MDFcngNE.Close()
+                MDFcngNE.Show(Me)
+                MDFcngNE.BringToFront()
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -419,7 +466,15 @@ Public Class MDIParent2
 
     Private Sub MainGateFacingNorthToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainGateFacingNorthToolStripMenuItem.Click
         Try
-            Call MainGateFacingEastToolStripMenuItem_Click(sender, e)
+            If lCnfrm.Text = "" Then
+                Label3.Text = "8"
+                CusDtl.ShowDialog()
+            ElseIf lCnfrm.Text = "1" Then
+                Call cls()
+                MDFcngN.Close()
+                MDFcngN.Show(Me)
+                MDFcngN.BringToFront()
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
