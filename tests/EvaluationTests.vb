@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Reflection
 
 Public Class EvaluationTests
@@ -110,7 +109,7 @@ Public Class EvaluationTests
         f.Button21.PerformClick()
         Assert.Equal({"Kitchen | Keep a red bulb lit in the south-east and move the stove away from the north wall.", "5"}, rows)
         Assert.Empty(Messages)
-        Assert.Contains("Kitchen: Keep a red bulb lit", PrintedText(since))
+        Assert.Contains("Kitchen: Keep a red bulb lit", PrintedText(since, "Remedies For Your House"))
         Assert.Empty(Messages)
     End Sub
 
@@ -128,24 +127,6 @@ Public Class EvaluationTests
         f.Button21.PerformClick()
         Assert.Equal({"रसोई | आग्नेय कोण में लाल बल्ब जलाए रखें और चूल्हे को उत्तर की दीवार से हटाएँ।"}, rows)
     End Sub
-
-    ''' <summary>The text of the remedy report that the PDF printer wrote after the given time.</summary>
-    Private Function PrintedText(ByVal since As Date) As String
-        Dim dir As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        For i As Integer = 1 To 60
-            Threading.Thread.Sleep(500)
-            If Directory.Exists(dir) Then
-                For Each pdf As String In Directory.GetFiles(dir, "*.pdf")
-                    If File.GetLastWriteTime(pdf) > since Then
-                        Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                        Dim text As String = p.StandardOutput.ReadToEnd()
-                        If text.StartsWith("Remedies For Your House") Then Return text
-                    End If
-                Next
-            End If
-        Next
-        Return ""
-    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Quit()

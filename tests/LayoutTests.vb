@@ -1,5 +1,3 @@
-Imports System.IO
-
 Public Class LayoutTests
     Implements IDisposable
 
@@ -127,32 +125,16 @@ Public Class LayoutTests
         Dim name = "PRINT TEST " & Date.Now.Ticks
         Dim f = SouthEast(name)
         Show(f, "40", "66", "3")
-        Dim dir = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim started = Date.Now.AddSeconds(-2)
         f.btnPrnt.PerformClick()
-        Dim text As String = Nothing
-        For i = 1 To 120
-            If Directory.Exists(dir) Then
-                text = Directory.GetFiles(dir, "*.pdf").Where(Function(p) File.GetLastWriteTime(p) >= started) _
-                    .Select(AddressOf PdfText).FirstOrDefault(Function(t) t.Contains(name))
-            End If
-            If text IsNot Nothing Then Exit For
-            Threading.Thread.Sleep(500)
-        Next
-        Assert.NotNull(text)
+        Dim text As String = PrintedText(started, name)
+        Assert.NotEqual("", text)
         ' Mono prints text at one point per page unit (the unit is 1/100 inch), so the lines below
         ' y 841 (colours, footers) fall off the A4 page; Print Preview shows them.
         For Each line In {"Address : Demo Map", "Plot Size = 40' x 66'", "15' x 14'", "13' x 12'", "8' x 6'"}
             Assert.Contains(line, text)
         Next
     End Sub
-
-    Private Function PdfText(ByVal pdf As String) As String
-        Dim p = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim t = p.StandardOutput.ReadToEnd()
-        p.WaitForExit()
-        Return t
-    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Quit()

@@ -51,6 +51,25 @@ Module Ui
         Application.DoEvents()
     End Sub
 
+    ''' <summary>The text of the first PDF that the PDF printer wrote after since and that holds mark; "" when none comes.</summary>
+    Function PrintedText(ByVal since As Date, ByVal mark As String) As String
+        Dim dir As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        For i As Integer = 1 To 60
+            Threading.Thread.Sleep(500)
+            If Directory.Exists(dir) Then
+                For Each pdf As String In Directory.GetFiles(dir, "*.pdf")
+                    If File.GetLastWriteTime(pdf) > since Then
+                        Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                        Dim text As String = p.StandardOutput.ReadToEnd()
+                        p.WaitForExit()
+                        If text.Contains(mark) Then Return text
+                    End If
+                Next
+            End If
+        Next
+        Return ""
+    End Function
+
     Sub Quit()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
             f.Close()
