@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class ProblemOfVeedhiShoolas
+Partial Class GuidancePage
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -20,13 +20,13 @@ Partial Class ProblemOfVeedhiShoolas
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ProblemOfVeedhiShoolas))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(GuidancePage))
         Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.BackButton = New System.Windows.Forms.Button()
         Me.PictureBox6 = New System.Windows.Forms.PictureBox()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.SplitContainer2 = New System.Windows.Forms.SplitContainer()
-        Me.Button4 = New System.Windows.Forms.Button()
+        Me.TitleButton = New System.Windows.Forms.Button()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.SplitContainer1.Panel1.SuspendLayout()
@@ -48,7 +48,7 @@ Partial Class ProblemOfVeedhiShoolas
         '
         'SplitContainer1.Panel1
         '
-        Me.SplitContainer1.Panel1.Controls.Add(Me.Button1)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.BackButton)
         Me.SplitContainer1.Panel1.Controls.Add(Me.PictureBox6)
         Me.SplitContainer1.Panel1.Controls.Add(Me.PictureBox1)
         '
@@ -60,25 +60,25 @@ Partial Class ProblemOfVeedhiShoolas
         Me.SplitContainer1.TabIndex = 20
         Me.SplitContainer1.TabStop = False
         '
-        'Button1
+        'BackButton
         '
-        Me.Button1.BackColor = System.Drawing.Color.Maroon
-        Me.Button1.BackgroundImage = My.Resources.Resources.btn
-        Me.Button1.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Button1.FlatAppearance.BorderSize = 0
-        Me.Button1.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Transparent
-        Me.Button1.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Transparent
-        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.Button1.Location = New System.Drawing.Point(0, 471)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(173, 29)
-        Me.Button1.TabIndex = 4
-        Me.Button1.Text = "<< BACK"
-        Me.Button1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Button1.UseVisualStyleBackColor = False
-        Me.Button1.Visible = False
+        Me.BackButton.BackColor = System.Drawing.Color.Maroon
+        Me.BackButton.BackgroundImage = My.Resources.Resources.btn
+        Me.BackButton.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.BackButton.FlatAppearance.BorderSize = 0
+        Me.BackButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Transparent
+        Me.BackButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Transparent
+        Me.BackButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BackButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BackButton.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.BackButton.Location = New System.Drawing.Point(0, 471)
+        Me.BackButton.Name = "BackButton"
+        Me.BackButton.Size = New System.Drawing.Size(173, 29)
+        Me.BackButton.TabIndex = 4
+        Me.BackButton.Text = "<< BACK"
+        Me.BackButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.BackButton.UseVisualStyleBackColor = False
+        Me.BackButton.Visible = False
         '
         'PictureBox6
         '
@@ -113,7 +113,7 @@ Partial Class ProblemOfVeedhiShoolas
         'SplitContainer2.Panel1
         '
         Me.SplitContainer2.Panel1.BackColor = System.Drawing.Color.PapayaWhip
-        Me.SplitContainer2.Panel1.Controls.Add(Me.Button4)
+        Me.SplitContainer2.Panel1.Controls.Add(Me.TitleButton)
         Me.SplitContainer2.Panel1.RightToLeft = System.Windows.Forms.RightToLeft.No
         '
         'SplitContainer2.Panel2
@@ -125,21 +125,19 @@ Partial Class ProblemOfVeedhiShoolas
         Me.SplitContainer2.TabIndex = 1
         Me.SplitContainer2.TabStop = False
         '
-        'Button4
+        'TitleButton
         '
-        Me.Button4.BackColor = System.Drawing.Color.PapayaWhip
-        Me.Button4.BackgroundImage = My.Resources.Resources.VeediShola11
-        Me.Button4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.Button4.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Button4.Enabled = False
-        Me.Button4.Font = New System.Drawing.Font("Monotype Corsiva", 27.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button4.Location = New System.Drawing.Point(0, 0)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(627, 154)
-        Me.Button4.TabIndex = 6
-        Me.Button4.Text = "OVERCOMING THE PROBLEM OF VEEDHI SHOOLAS"
-        Me.Button4.TextAlign = System.Drawing.ContentAlignment.TopLeft
-        Me.Button4.UseVisualStyleBackColor = False
+        Me.TitleButton.BackColor = System.Drawing.Color.PapayaWhip
+        Me.TitleButton.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.TitleButton.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TitleButton.Enabled = False
+        Me.TitleButton.Font = New System.Drawing.Font("Monotype Corsiva", 27.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TitleButton.Location = New System.Drawing.Point(0, 0)
+        Me.TitleButton.Name = "TitleButton"
+        Me.TitleButton.Size = New System.Drawing.Size(627, 154)
+        Me.TitleButton.TabIndex = 6
+        Me.TitleButton.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TitleButton.UseVisualStyleBackColor = False
         '
         'RichTextBox1
         '
@@ -160,7 +158,7 @@ Partial Class ProblemOfVeedhiShoolas
         '
         Me.Timer1.Enabled = True
         '
-        'ProblemOfVeedhiShoolas
+        'GuidancePage
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -169,10 +167,9 @@ Partial Class ProblemOfVeedhiShoolas
         Me.Controls.Add(Me.SplitContainer1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
-        Me.Name = "ProblemOfVeedhiShoolas"
+        Me.Name = "GuidancePage"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Overcoming The Problem Of Veedhi Shoolas"
         Me.SplitContainer1.Panel1.ResumeLayout(False)
         Me.SplitContainer1.Panel2.ResumeLayout(False)
         Me.SplitContainer1.ResumeLayout(False)
@@ -188,8 +185,8 @@ Partial Class ProblemOfVeedhiShoolas
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
-    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents TitleButton As System.Windows.Forms.Button
     Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents BackButton As System.Windows.Forms.Button
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class
