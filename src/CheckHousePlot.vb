@@ -160,10 +160,10 @@ Public Class CheckHousePlot
             End If
             Do While (i <= k)
                 ac = Asc(Mid(l, i, 1))
-                ' Anything other than uppercase letters, space, parentheses or character codes 46
-                ' to 57 ends the scan at once, and that character is reported in the message
+                ' Anything other than uppercase letters, space, "-", "/", "+", "*" or the digits
+                ' ends the scan at once, and that character is reported in the message
                 ' below.
-                If (ac < 65 Or ac > 90) And ac <> 32 And ac <> 40 And ac <> 41 And Not (ac > 45 And ac < 58) Then
+                If (ac < 65 Or ac > 90) And ac <> 32 And ac <> 42 And ac <> 43 And ac <> 45 And Not (ac > 46 And ac < 58) Then
                     i = k + 1
                     sp = "t"
                     sp_ch = Chr(ac)
