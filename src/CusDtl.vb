@@ -52,8 +52,8 @@ Public Class CusDtl
                 End If
 
                 ' Each placeholder is rejected above, so CInt here only ever sees numbers.
-                ' February allows 29 days when the year divides by 4, otherwise 28.
-                If (CInt(cy.Text) Mod 4 = 0) And CInt(cm.Text) = 2 Then
+                ' February allows 29 days in a leap year, otherwise 28.
+                If Date.IsLeapYear(CInt(cy.Text)) And CInt(cm.Text) = 2 Then
                     If CInt(cd.Text) > 29 Then
                         MsgBox("Please Enter Valid Date First !")
                         cd.Focus()
