@@ -12,9 +12,9 @@ Public Class DrawingRoom
             ' English text is loaded first; the Hindi row replaces it only when AboutVaastuH has
             ' ID 37, otherwise the English text stays on screen.
             If MDIParent2.lbllng.Text = "Hindi" Then
-                RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                 Call executereader("Select * from AboutVaastuH where ID=37")
                 If MyReader.Read Then
+                    RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                     RichTextBox1.Text = MyReader("Intro")
                 End If
             Else
