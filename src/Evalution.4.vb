@@ -1,5 +1,7 @@
 Partial Public Class Evalution
     Inherits System.Windows.Forms.Form
+    ''' <summary>The remedy box's own font, kept before a Hindi remedy first changes it.</summary>
+    Private Shared rmdyFont As Font
 
     Private Sub txtBdRm4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBdRm4.SelectedIndexChanged
         Try
@@ -140,8 +142,7 @@ Partial Public Class Evalution
 
             ' The maximum marks are scaled by 10 before dividing, and integer division drops the
             ' remainder. For example, tr = 90 and avrg = 18 gives 9000 \ 180 = 50. If avrg is 0,
-            ' the division throws, the empty Catch swallows it, and the old result stays on
-            ' screen.
+            ' the division throws and the Catch clears the result and rating.
             TexResult.Text = tr * 100 \ (avrg * 10)
             ' The bands cover 0 to 100 only. A negative result or one above 100 leaves Label12
             ' showing its previous rating.
@@ -158,6 +159,8 @@ Partial Public Class Evalution
             ' like "50 %".
             TexResult.Text = TexResult.Text + " %"
         Catch ex As Exception
+            TexResult.Text = ""
+            Label12.Text = ""
         End Try
 
     End Sub
@@ -193,13 +196,15 @@ Partial Public Class Evalution
                 Rmdy.txtRmdy.Text = MyReader("" & txtchldRm.Text & "Rmdy")
             End If
 
-            ' The English text is loaded first and then replaced by the Hindi row. If the Hindi
-            ' row is missing, the English text stays, but with the Hindi font already applied.
+            ' The box starts from its own font. The English text is loaded first and then replaced
+            ' by the Hindi row, which brings the Hindi font; without that row the English text stays.
+            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
+            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
-                Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("select * from RmdyH where ID=8")
                 If MyReader.Read = True Then
 
+                    Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     Rmdy.txtRmdy.Text = MyReader("" & txtchldRm.Text & "Rmdy")
                 End If
             Else
@@ -230,11 +235,13 @@ Partial Public Class Evalution
             If MyReader.Read = True Then
                 Rmdy.txtRmdy.Text = MyReader("" & txtKtn2.Text & "Rmdy")
             End If
+            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
+            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
-                Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("select * from RmdyH where ID=3")
                 If MyReader.Read = True Then
 
+                    Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     Rmdy.txtRmdy.Text = MyReader("" & txtKtn2.Text & "Rmdy")
                 End If
             Else
@@ -255,11 +262,13 @@ Partial Public Class Evalution
             If MyReader.Read = True Then
                 Rmdy.txtRmdy.Text = MyReader("" & txtBdRm2.Text & "Rmdy")
             End If
+            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
+            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
-                Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("select * from RmdyH where ID=5")
                 If MyReader.Read = True Then
 
+                    Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     Rmdy.txtRmdy.Text = MyReader("" & txtBdRm2.Text & "Rmdy")
                 End If
             Else
@@ -279,11 +288,13 @@ Partial Public Class Evalution
             If MyReader.Read = True Then
                 Rmdy.txtRmdy.Text = MyReader("" & txtBdRm3.Text & "Rmdy")
             End If
+            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
+            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
-                Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("select * from RmdyH where ID=6")
                 If MyReader.Read = True Then
 
+                    Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     Rmdy.txtRmdy.Text = MyReader("" & txtBdRm3.Text & "Rmdy")
                 End If
             Else
@@ -303,11 +314,13 @@ Partial Public Class Evalution
             If MyReader.Read = True Then
                 Rmdy.txtRmdy.Text = MyReader("" & txtBdRm4.Text & "Rmdy")
             End If
+            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
+            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
-                Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("select * from RmdyH where ID=7")
                 If MyReader.Read = True Then
 
+                    Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     Rmdy.txtRmdy.Text = MyReader("" & txtBdRm4.Text & "Rmdy")
                 End If
             Else
@@ -327,11 +340,13 @@ Partial Public Class Evalution
             If MyReader.Read = True Then
                 Rmdy.txtRmdy.Text = MyReader("" & txtTlt2.Text & "Rmdy")
             End If
+            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
+            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
-                Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("select * from RmdyH where ID=16")
                 If MyReader.Read = True Then
 
+                    Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     Rmdy.txtRmdy.Text = MyReader("" & txtTlt2.Text & "Rmdy")
                 End If
             Else
@@ -351,11 +366,13 @@ Partial Public Class Evalution
             If MyReader.Read = True Then
                 Rmdy.txtRmdy.Text = MyReader("" & txtTlt3.Text & "Rmdy")
             End If
+            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
+            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
-                Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("select * from RmdyH where ID=17")
                 If MyReader.Read = True Then
 
+                    Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     Rmdy.txtRmdy.Text = MyReader("" & txtTlt3.Text & "Rmdy")
                 End If
             Else
@@ -375,11 +392,13 @@ Partial Public Class Evalution
             If MyReader.Read = True Then
                 Rmdy.txtRmdy.Text = MyReader("" & txtTlt4.Text & "Rmdy")
             End If
+            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
+            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
-                Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("select * from RmdyH where ID=18")
                 If MyReader.Read = True Then
 
+                    Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     Rmdy.txtRmdy.Text = MyReader("" & txtTlt4.Text & "Rmdy")
                 End If
             Else
