@@ -65,6 +65,7 @@ Public Class MDFcngE
         Try
             PrintDocument1.Print()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -1274,6 +1275,7 @@ Public Class MDFcngE
             ' the preview just shown.
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
