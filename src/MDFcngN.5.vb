@@ -5,7 +5,7 @@ Partial Public Class MDFcngN
 
     Private Sub btnMtchng_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPPrvw.Click
 
-        ' Any failure here is dropped without a message, unlike the other handlers.
+        ' Any failure here is shown in a message, like the other handlers.
         Try
             PrintPreviewDialog1.ShowDialog()
             ' Settings are copied only after the preview closes, so they apply to the next print,
@@ -13,7 +13,7 @@ Partial Public Class MDFcngN
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub SImz(ByVal n As Integer)
@@ -138,13 +138,14 @@ Partial Public Class MDFcngN
             Dim leftBlnk2 As String = ""
             ' The plan is drawn at the page origin at its own size. Text goes at fixed positions
             ' in page units, with client details at the top and the footer from 964 down.
+            Using fntBig As New Font(fnm, fSze + 3, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World), fntReg As New Font(fnm, fSze, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World), fntAnsi As New Font(fnm, fSze, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World, CType(0, Byte))
             e.Graphics.DrawImage(PictureBox2.Image, New Point(0, 0))
             ' The name is drawn 3 units larger than the other text.
-            e.Graphics.DrawString(lName.Text, New Font(fnm, fSze + 3, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World), Brushes.Black, 46, 22)
-            e.Graphics.DrawString(LAdd.Text, New Font(fnm, fSze, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World), Brushes.Black, 46, 55)
-            e.Graphics.DrawString(Label3.Text, New Font(fnm, fSze, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World), Brushes.Black, 46, 82)
-            e.Graphics.DrawString(lClr.Text, New Font(fnm, fSze, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World), Brushes.Black, 46, 964)
-            e.Graphics.DrawString(lAbtUs.Text, New Font(fnm, fSze, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World, CType(0, Byte)), Brushes.Black, 46, 1000)
+            e.Graphics.DrawString(lName.Text, fntBig, Brushes.Black, 46, 22)
+            e.Graphics.DrawString(LAdd.Text, fntReg, Brushes.Black, 46, 55)
+            e.Graphics.DrawString(Label3.Text, fntReg, Brushes.Black, 46, 82)
+            e.Graphics.DrawString(lClr.Text, fntReg, Brushes.Black, 46, 964)
+            e.Graphics.DrawString(lAbtUs.Text, fntAnsi, Brushes.Black, 46, 1000)
             lline.Text = "---------------------------------------------------------------------------------------------------------------------------------------------------------------------------------------"
             ' Centre the footer on an assumed line width of 190 characters. A 40-character footer
             ' gives sp = 150, y = 75 and 76 leading spaces, since the loop runs from 0 to y
@@ -173,9 +174,10 @@ Partial Public Class MDFcngN
             For j = 0 To z
                 leftBlnk2 = ChrW(160) & leftBlnk2
             Next
-            e.Graphics.DrawString(lline.Text, New Font(fnm, fSze, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World, CType(0, Byte)), Brushes.Black, 46, 1012)
-            e.Graphics.DrawString(leftBlnk & LFtr.Text, New Font(fnm, fSze, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World, CType(0, Byte)), Brushes.Black, 46, 1036)
-            e.Graphics.DrawString(leftBlnk2 & lftr2.Text, New Font(fnm, fSze, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World, CType(0, Byte)), Brushes.Black, 46, 1053)
+            e.Graphics.DrawString(lline.Text, fntAnsi, Brushes.Black, 46, 1012)
+            e.Graphics.DrawString(leftBlnk & LFtr.Text, fntAnsi, Brushes.Black, 46, 1036)
+            e.Graphics.DrawString(leftBlnk2 & lftr2.Text, fntAnsi, Brushes.Black, 46, 1053)
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
