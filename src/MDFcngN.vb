@@ -67,10 +67,10 @@ Partial Public Class MDFcngN
     Private Sub btnPrnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrnt.Click
         Try
             ' This prints straight to the default printer without a dialog. Any printing error is
-            ' ignored, so the user sees no message.
+            ' shown to the user in a message.
             PrintDocument1.Print()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
