@@ -52,9 +52,10 @@ Partial Public Class MDFcngNE
     Private Sub btnPrnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrnt.Click
         Try
             ' Prints straight away with PrintDocument1's current settings without opening
-            ' PrintDialog1. Any exception is dropped with no message.
+            ' PrintDialog1. Any exception is shown to the user in a message box.
             PrintDocument1.Print()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
