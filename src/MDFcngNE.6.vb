@@ -10,10 +10,11 @@ Partial Public Class MDFcngNE 'House entry at NE location and to new priting and
 
         Try
             ' The preview is shown first. Printer settings copied afterwards apply only to
-            ' printing done later. Any error is silently ignored.
+            ' printing done later. Any error is shown to the user.
             PrintPreviewDialog1.ShowDialog()
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -153,13 +154,14 @@ Partial Public Class MDFcngNE 'House entry at NE location and to new priting and
             e.Graphics.DrawImage(PictureBox2.Image, New System.Drawing.Point(0, 0))
             ' Sizes are in world units, so the name prints 3 units larger (15.1) than the other
             ' texts (12.1).
-            e.Graphics.DrawString(lName.Text, New Font(fnt, sz + 3, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 22)
-            e.Graphics.DrawString(LAdd.Text, New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 55)
-            e.Graphics.DrawString(Label3.Text, New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 82)
+            Using fntL As New Font(fnt, sz + 3, FontStyle.Regular, GraphicsUnit.World), fntN As New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World), fntA As New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World, 0)
+            e.Graphics.DrawString(lName.Text, fntL, Brushes.Black, 46, 22)
+            e.Graphics.DrawString(LAdd.Text, fntN, Brushes.Black, 46, 55)
+            e.Graphics.DrawString(Label3.Text, fntN, Brushes.Black, 46, 82)
             ' These fixed y positions (964, 1000, then 1012 to 1053 for the footer) place the
             ' texts below the drawing and keep the footer at the bottom of the page.
-            e.Graphics.DrawString(lClr.Text, New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 964)
-            e.Graphics.DrawString(lAbtUs.Text, New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World, 0), Brushes.Black, 46, 1000)
+            e.Graphics.DrawString(lClr.Text, fntN, Brushes.Black, 46, 964)
+            e.Graphics.DrawString(lAbtUs.Text, fntA, Brushes.Black, 46, 1000)
 
             'Footer printing
             lline.Text = "---------------------------------------------------------------------------------------------------------------------------------------------------------------------------------------"
@@ -191,9 +193,10 @@ Partial Public Class MDFcngNE 'House entry at NE location and to new priting and
                 o1line = ChrW(&HA0) & o1line
             Next
 
-            e.Graphics.DrawString(lline.Text, New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World, 0), Brushes.Black, 46, 1012)
-            e.Graphics.DrawString(lres & LFtr.Text, New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World, 0), Brushes.Black, 46, 1036)
-            e.Graphics.DrawString(o1line & lftr2.Text, New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World, 0), Brushes.Black, 46, 1053)
+            e.Graphics.DrawString(lline.Text, fntA, Brushes.Black, 46, 1012)
+            e.Graphics.DrawString(lres & LFtr.Text, fntA, Brushes.Black, 46, 1036)
+            e.Graphics.DrawString(o1line & lftr2.Text, fntA, Brushes.Black, 46, 1053)
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
