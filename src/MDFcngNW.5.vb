@@ -8,6 +8,7 @@ Partial Public Class MDFcngNW
             ' PrintDocument1 already had.
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
