@@ -52,9 +52,10 @@ Partial Public Class MDFcngNW
     Private Sub btnPrnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrnt.Click
         Try
             ' Prints with PrintDocument1's current settings and shows no dialog. Any exception is
-            ' caught and discarded, so a failed print shows no message.
+            ' caught and its message is shown.
             PrintDocument1.Print()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
