@@ -52,7 +52,7 @@ Partial Public Class MDFcngS
             ' shown first.
             PrintDocument1.Print()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class
