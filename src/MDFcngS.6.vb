@@ -6,6 +6,7 @@ Partial Public Class MDFcngS
             PrintPreviewDialog1.ShowDialog()
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -116,13 +117,14 @@ Partial Public Class MDFcngS
 
             ' GraphicsUnit.World makes font sizes page units, matching the fixed coordinates. The
             ' name is drawn 3 units larger than the other lines.
-            e.Graphics.DrawString(lName.Text, New Font(fontname, fontsize + 3, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 22)
-            e.Graphics.DrawString(LAdd.Text, New Font(fontname, fontsize, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 55)
-            e.Graphics.DrawString(Label3.Text, New Font(fontname, fontsize, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 82)
+            Using fBig As New Font(fontname, fontsize + 3, FontStyle.Regular, GraphicsUnit.World), fReg As New Font(fontname, fontsize, FontStyle.Regular, GraphicsUnit.World), fAnsi As New Font(fontname, fontsize, FontStyle.Regular, GraphicsUnit.World, Nothing)
+            e.Graphics.DrawString(lName.Text, fBig, Brushes.Black, 46, 22)
+            e.Graphics.DrawString(LAdd.Text, fReg, Brushes.Black, 46, 55)
+            e.Graphics.DrawString(Label3.Text, fReg, Brushes.Black, 46, 82)
 
-            e.Graphics.DrawString(lClr.Text, New Font(fontname, fontsize, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 964)
+            e.Graphics.DrawString(lClr.Text, fReg, Brushes.Black, 46, 964)
 
-            e.Graphics.DrawString(lAbtUs.Text, New Font(fontname, fontsize, FontStyle.Regular, GraphicsUnit.World, Nothing), Brushes.Black, 46, 1000)
+            e.Graphics.DrawString(lAbtUs.Text, fAnsi, Brushes.Black, 46, 1000)
 
             'And the line below it
             lline.Text = "---------------------------------------------------------------------------------------------------------------------------------------------------------------------------------------"
@@ -155,10 +157,11 @@ Partial Public Class MDFcngS
                 ft2s = ("" & ChrW(160)) + ft2s
             Next
 
-            e.Graphics.DrawString(lline.Text, New Font(fontname, fontsize, FontStyle.Regular, GraphicsUnit.World, Nothing), Brushes.Black, 46, 1012)
+            e.Graphics.DrawString(lline.Text, fAnsi, Brushes.Black, 46, 1012)
             'And then there is the footer line
-            e.Graphics.DrawString((ftrs + LFtr.Text), New Font(fontname, fontsize, FontStyle.Regular, GraphicsUnit.World, Nothing), Brushes.Black, 46, 1036)
-            e.Graphics.DrawString((ft2s + lftr2.Text), New Font(fontname, fontsize, FontStyle.Regular, GraphicsUnit.World, Nothing), Brushes.Black, 46, 1053)
+            e.Graphics.DrawString((ftrs + LFtr.Text), fAnsi, Brushes.Black, 46, 1036)
+            e.Graphics.DrawString((ft2s + lftr2.Text), fAnsi, Brushes.Black, 46, 1053)
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
