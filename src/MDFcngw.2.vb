@@ -51,14 +51,14 @@ Partial Public Class MDFcngw
 
     ''' <summary>
     ''' Prints with PrintDocument1's current printer settings and shows no print dialog. Any failure
-    ''' is ignored, so the user sees no message.
+    ''' is shown to the user in a message box.
     ''' </summary>
     Private Sub btnPrnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrnt.Click
         Try
             PrintDocument1.Print()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
