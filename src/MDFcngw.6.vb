@@ -10,6 +10,7 @@ Partial Public Class MDFcngw
             ' and prints, not this one.
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -29,13 +30,14 @@ Partial Public Class MDFcngw
 
             '...FORM LAYOUT...
 
+            Using fntL As New Font(fnt, sz + 3, FontStyle.Regular, GraphicsUnit.World), fntR As New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World), fntF As New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World, 0)
             e.Graphics.DrawImage(PictureBox2.Image, New Point(0, 0))         'IMAGE
-            e.Graphics.DrawString(lName.Text, New Font(fnt, sz + 3, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 22)    'NAME
-            e.Graphics.DrawString(LAdd.Text, New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 55)          'ADDRESS
-            e.Graphics.DrawString(Label3.Text, New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 82)                'DIRECTION & ROOM
-            e.Graphics.DrawString(lClr.Text, New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 964)       'COLOUR SUGGESTION
+            e.Graphics.DrawString(lName.Text, fntL, Brushes.Black, 46, 22)    'NAME
+            e.Graphics.DrawString(LAdd.Text, fntR, Brushes.Black, 46, 55)          'ADDRESS
+            e.Graphics.DrawString(Label3.Text, fntR, Brushes.Black, 46, 82)                'DIRECTION & ROOM
+            e.Graphics.DrawString(lClr.Text, fntR, Brushes.Black, 46, 964)       'COLOUR SUGGESTION
 
-            e.Graphics.DrawString(lAbtUs.Text, New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World, 0), Brushes.Black, 46, 1000) 'FOOTER
+            e.Graphics.DrawString(lAbtUs.Text, fntF, Brushes.Black, 46, 1000) 'FOOTER
 
             Dim cnt1 As Integer
             Dim cnt2 As Integer
@@ -70,9 +72,10 @@ Partial Public Class MDFcngw
                 spc2 = ChrW(160) & spc2
             Next
 
-            e.Graphics.DrawString(lline.Text, New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World, 0), Brushes.Black, 46, 1012)
-            e.Graphics.DrawString(spc1 & LFtr.Text, New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World, 0), Brushes.Black, 46, 1036)
-            e.Graphics.DrawString(spc2 & lftr2.Text, New Font(fnt, sz, FontStyle.Regular, GraphicsUnit.World, 0), Brushes.Black, 46, 1053)
+            e.Graphics.DrawString(lline.Text, fntF, Brushes.Black, 46, 1012)
+            e.Graphics.DrawString(spc1 & LFtr.Text, fntF, Brushes.Black, 46, 1036)
+            e.Graphics.DrawString(spc2 & lftr2.Text, fntF, Brushes.Black, 46, 1053)
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
