@@ -153,9 +153,10 @@ Module Module1
             open_connect()
             MyCommand = New OleDbCommand(Str, MyConnection)
             MyCommand.ExecuteNonQuery()
-            close_connect()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            close_connect()
         End Try
     End Sub
     '----- This Function is responsible for filling  all types of Fill the Data in data grid -----
@@ -355,8 +356,8 @@ Module Module1
                 ' Nothing compared with an Integer is 0, so this tests for pending bytes.
                 If SMSPort.BytesToRead <> Nothing And SMSPort.IsOpen = True Then
                     While SMSPort.BytesToRead <> Nothing
-                        SMSPort.Read(Buffer, 0, SMSPort.ReadBufferSize)
-                        Message += Encoding.ASCII.GetString(Buffer)
+                        Dim BytesRead As Integer = SMSPort.Read(Buffer, 0, SMSPort.ReadBufferSize)
+                        Message += Encoding.ASCII.GetString(Buffer, 0, BytesRead)
 
                         ' A ">" reply is the modem prompt to send the message text after AT+CMGS.
                         If Message.Contains(">") Then _ContSMS = True
@@ -368,8 +369,7 @@ Module Module1
                             RaiseEvent Sending(True)
                             _Wait = False
                             Message = String.Empty
-                            ' A fresh zeroed buffer keeps bytes from this chunk from being decoded
-                            ' again with the next one, because GetString decodes the whole array.
+                            ' A fresh zeroed buffer is allocated for the next chunk.
                             ReDim Buffer(SMSPort.ReadBufferSize)
                         End If
                     End While
