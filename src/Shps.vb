@@ -10,8 +10,8 @@ Public Class Shps
     Dim tblNme As String
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNxt.Click
         Try
-            ' The counter moves before the page is loaded, so if the query throws, the new page
-            ' number stays with the previous text and images.
+            ' The counter moves before the page is loaded; if the query throws, it is moved back
+            ' so it still matches the previous text and images.
             vlu = vlu + 1
             If vlu = 2 Then
                 BtnPrv.Enabled = True
@@ -56,6 +56,8 @@ Public Class Shps
                 BtnNxt.Enabled = False
             End If
         Catch ex As Exception
+            vlu = vlu - 1
+            BtnPrv.Enabled = vlu > 1
             MsgBox(ex.Message)
         End Try
 
@@ -104,6 +106,8 @@ Public Class Shps
             End If
 
         Catch ex As Exception
+            vlu = vlu + 1
+            BtnNxt.Enabled = vlu < 6
             MsgBox(ex.Message)
         End Try
 
