@@ -60,10 +60,11 @@ Public Class MDFcngSW
     Private Sub btnPrnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrnt.Click
         Try
 
-            ' Any exception while printing is discarded without a message.
+            ' Any exception while printing is shown in a message.
             PrintDocument1.Print()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -699,6 +700,7 @@ Public Class MDFcngSW
             ' clicks, not to the preview just shown.
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
