@@ -54,6 +54,8 @@ Public Class EffectsOfCorner
                 PictureBox2.Image = My.Resources.S_E_Corner
             End If
         Catch ex As Exception
+            vlu -= 1
+            Button2.Enabled = vlu > 1
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -78,6 +80,8 @@ Public Class EffectsOfCorner
                 Button2.Enabled = False
             End If
         Catch ex As Exception
+            vlu += 1
+            Button1.Enabled = vlu < 4
             MsgBox(ex.Message)
         End Try
     End Sub

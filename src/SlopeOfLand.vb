@@ -88,6 +88,8 @@ Public Class SlopeOfLand
                 Button1.Enabled = False
             End If
         Catch ex As Exception
+            vlu -= 1
+            Button2.Enabled = vlu > 1
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -136,6 +138,8 @@ Public Class SlopeOfLand
                 Button2.Enabled = False
             End If
         Catch ex As Exception
+            vlu += 1
+            Button1.Enabled = vlu < 8
             MsgBox(ex.Message)
         End Try
     End Sub

@@ -65,6 +65,8 @@ Public Class VeediShoola
                 Button1.Enabled = False
             End If
         Catch ex As Exception
+            vlu = vlu - 1
+            Button2.Enabled = vlu > 1
             MsgBox(ex.Message)
         End Try
 
@@ -120,6 +122,8 @@ Public Class VeediShoola
                 Button2.Enabled = False
             End If
         Catch ex As Exception
+            vlu = vlu + 1
+            Button1.Enabled = vlu < 8
             MsgBox(ex.Message)
         End Try
     End Sub

@@ -48,6 +48,8 @@ Public Class WllBr
                     BtnNxt.Enabled = False
             End If
         Catch ex As Exception
+            vlu -= 1
+            BtnPrv.Enabled = vlu > 1
             MsgBox(ex.Message)
         End Try
 
@@ -86,6 +88,8 @@ Public Class WllBr
                 BtnPrv.Enabled = False
             End If
         Catch ex As Exception
+            vlu += 1
+            BtnNxt.Enabled = vlu < 4
             MsgBox(ex.Message)
         End Try
 
