@@ -12,13 +12,12 @@ Public Class ChrOfVstu
             If MyReader.Read Then
                 RichTextBox1.Text = CType(MyReader.Item("Intro"), String)
             End If
-            ' If the Hindi query finds no row, the English text loaded above stays, but the font
-            ' below is still switched.
+            ' If the Hindi query finds no row, the English text loaded above stays in its own font.
             If MDIParent2.lbllng.Text = "Hindi" Then
 
-                RichTextBox1.Font = New Font("FS HINDI", 15.4!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                 executereader("Select * from AboutVaastuH where ID=22")
                 If MyReader.Read Then
+                    RichTextBox1.Font = New Font("FS HINDI", 15.4!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                     RichTextBox1.Text = CType(MyReader.Item("Intro"), String)
                 End If
 

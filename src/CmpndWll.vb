@@ -16,9 +16,9 @@ Public Class CmpndWll
             ' English loads first; the Hindi row replaces it only when Hindi is chosen and row 23
             ' exists, so English remains the fallback.
             If MDIParent2.lbllng.Text = "Hindi" Then
-                txt1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("Select * from AboutVaastuH where ID=23")
                 If MyReader.Read Then
+                    txt1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     txt1.Text = MyReader("Intro")
                 End If
 

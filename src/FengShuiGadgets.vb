@@ -12,11 +12,10 @@ Public Class FengShuiGadgets
                 RichTextBox1.Text = MyReader!Intro
             End If
             If MDIParent2.lbllng.Text = "Hindi" Then
-                RichTextBox1.Font = New System.Drawing.Font("Shusha", 15.4!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-                ' If no Hindi row with ID 7 is read, the English text stays, though the font is
-                ' already switched.
+                ' If no Hindi row with ID 7 is read, the English text stays in its own font.
                 executereader("Select * from AboutVaastuH where ID=7")
                 If MyReader.Read = True Then
+                    RichTextBox1.Font = New System.Drawing.Font("Shusha", 15.4!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
                     RichTextBox1.Text = MyReader!Intro
                 End If
             Else

@@ -11,11 +11,11 @@ Public Class FengShuiTips
             If MyReader.Read Then
                 RichTextBox1.Text = MyReader.Item("Intro")
             End If
-            ' If the Hindi row is missing, the English text stays but in the Hindi font.
+            ' If the Hindi row is missing, the English text stays in its own font.
             If My.Forms.MDIParent2.lbllng.Text = "Hindi" Then
-                Me.RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                 executereader("Select * from AboutVaastuH where ID=6")
                 If MyReader.Read Then
+                    Me.RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                     RichTextBox1.Text = MyReader.Item("Intro")
                 End If
             Else

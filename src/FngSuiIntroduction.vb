@@ -15,11 +15,11 @@ Public Class FngSuiIntroduction
 
             End If
             ' English text is read first, so if no Hindi row with ID 4 exists, the English text
-            ' stays but is shown in the Hindi font.
+            ' stays in its own font.
             If MDIParent2.lbllng.Text = "Hindi" Then
-                Me.RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                 executereader("Select * from AboutVaastuH where ID=4")
                 If MyReader.Read Then
+                    Me.RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                     Me.RichTextBox1.Text = MyReader.Item("Intro")
 
                 End If

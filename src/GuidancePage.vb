@@ -28,10 +28,10 @@ Public MustInherit Class GuidancePage
                 RichTextBox1.Text = MyReader.Item("Intro")
             End If
             If MDIParent2.lbllng.Text = "Hindi" Then
-                RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                 ' The Hindi row replaces the English text; without it the English text stays.
                 ReadRow("AboutVaastuH")
                 If MyReader.Read Then
+                    RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                     RichTextBox1.Text = MyReader.Item("Intro")
                 End If
             End If

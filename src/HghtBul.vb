@@ -14,10 +14,10 @@ Public Class HghtBul
             End If
 
             If MDIParent2.lbllng.Text = "Hindi" Then
-                RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 
                 executereader("Select * from AboutVaastuH where ID=15")
                 If MyReader.Read Then
+                    RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                     RichTextBox1.Text = MyReader.Item("Intro")
                 End If
             Else

@@ -10,12 +10,12 @@ Public Class Introduction
             If (MyReader.Read() = True) Then
                 RichTextBox1.Text = MyReader.Item("Intro")
             End If
-            ' The English text is already loaded, so with no Hindi row for ID 1 it stays, but
-            ' in the Hindi font.
+            ' The English text is already loaded, so with no Hindi row for ID 1 it stays in its
+            ' own font.
             If (MDIParent2.lbllng.Text = "Hindi") Then
-                RichTextBox1.Font = New System.Drawing.Font("FS HINDI", 15.4!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
                 executereader("Select * from AboutVaastuH where ID=1")
                 If (MyReader.Read() = True) Then
+                    RichTextBox1.Font = New System.Drawing.Font("FS HINDI", 15.4!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
                     RichTextBox1.Text = MyReader.Item("Intro")
                 End If
             End If

@@ -13,12 +13,11 @@ Public Class LandPlotSlctn
                 Label1.Text = MyReader.Item("Abt")
             End If
             If MDIParent2.lbllng.Text = "Hindi" Then
-                RichTextBox1.Font = New System.Drawing.Font("Shusha", 15.4!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-                Label1.Font = New System.Drawing.Font("Shusha", 15.4!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-                ' The English text loaded above stays if AboutVaastuH has no row 41, and it is
-                ' then shown in the Hindi font set just before.
+                ' The English text loaded above stays, in its own font, if AboutVaastuH has no row 41.
                 executereader("Select * from AboutVaastuH where ID=41")
                 If MyReader.Read Then
+                    RichTextBox1.Font = New System.Drawing.Font("Shusha", 15.4!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+                    Label1.Font = New System.Drawing.Font("Shusha", 15.4!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
                     RichTextBox1.Text = MyReader.Item("Intro")
                     Label1.Text = MyReader.Item("Abt")
                 End If

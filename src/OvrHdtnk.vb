@@ -14,9 +14,9 @@ Public Class OvrHdTnk
             ' English text stays when no Hindi row is found; only the exact label "Hindi"
             ' switches.
             If MDIParent2.lbllng.Text = "Hindi" Then
-                RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                 executereader("Select * from AboutVaastuH where ID=24")
                 If MyReader.Read Then
+                    RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                     RichTextBox1.Text = MyReader.Item("Intro")
                 End If
             Else

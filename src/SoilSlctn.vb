@@ -14,9 +14,9 @@ Public Class SoilSlctn
             ' The English text stays if the Hindi table has no row with ID 8, because English is
             ' loaded first.
             If MDIParent2.lbllng.Text = "Hindi" Then
-                RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                 executereader("Select * from AboutVaastuH where ID=8")
                 If MyReader.Read() Then
+                    RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                     RichTextBox1.Text = MyReader.Item("Intro")
                 End If
             End If

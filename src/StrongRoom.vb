@@ -12,11 +12,11 @@ Public Class StrongRoom
                 RichTextBox1.Text = MyReader.Item("Intro")
             End If
             If MDIParent2.lbllng.Text = "Hindi" Then
-                RichTextBox1.Font = New System.Drawing.Font("Shusha", 15.4!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
                 ' The Hindi row replaces the English text read above. Without a Hindi row, the
-                ' English text stays, shown in the Hindi font.
+                ' English text stays in its own font.
                 executereader("Select * from AboutVaastuH where ID=36")
                 If MyReader.Read Then
+                    RichTextBox1.Font = New System.Drawing.Font("Shusha", 15.4!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
                     RichTextBox1.Text = MyReader.Item("Intro")
                 End If
             Else

@@ -14,17 +14,14 @@ Public Class StudyRoom
             executereader("Select * from AboutVaastu where ID=72")
             If MyReader.Read Then RichTextBox3.Text = MyReader("Intro")
             ' Hindi rows are read after the English ones and overwrite them, so a missing Hindi
-            ' row leaves that box in English, set in the Hindi font.
+            ' row leaves that box in English, in its own font.
             If MDIParent2.lbllng.Text = "Hindi" Then
-                RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
-                RichTextBox2.Font = New Font("Fs Hindi", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
-                RichTextBox3.Font = New Font("Fs Hindi", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("Select * from AboutVaastuH where ID=34")
-                If MyReader.Read Then RichTextBox1.Text = MyReader("Intro")
+                If MyReader.Read Then RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0) : RichTextBox1.Text = MyReader("Intro")
                 executereader("Select * from AboutVaastuH where ID=71")
-                If MyReader.Read Then RichTextBox2.Text = MyReader("Intro")
+                If MyReader.Read Then RichTextBox2.Font = New Font("Fs Hindi", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0) : RichTextBox2.Text = MyReader("Intro")
                 executereader("Select * from AboutVaastuH where ID=72")
-                If MyReader.Read Then RichTextBox3.Text = MyReader("Intro")
+                If MyReader.Read Then RichTextBox3.Font = New Font("Fs Hindi", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0) : RichTextBox3.Text = MyReader("Intro")
             End If
             ' All three boxes fill the same panel, so only the shown one is visible; the overview
             ' is the default.

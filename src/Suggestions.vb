@@ -21,13 +21,12 @@ Public Class Suggestions
 
             If MDIParent2.lbllng.Text = "Hindi" Then
 
-                RichTextBox1.Font = New Font("Shusha", 15.4!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 
-                ' If the Hindi table has no row 5, the English text loaded above stays, but in the
-                ' Hindi font.
+                ' If the Hindi table has no row 5, the English text loaded above stays in its own font.
                 executereader("Select * from AboutVaastuH where ID=5")
 
                 If MyReader.Read Then
+                    RichTextBox1.Font = New Font("Shusha", 15.4!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 
                     RichTextBox1.Text = MyReader.Item("Intro")
 

@@ -11,10 +11,10 @@ Public Class Toilets
                 RichTextBox1.Text = MyReader.Item("Intro")
             End If
             If MDIParent2.lbllng.Text = "Hindi" Then
-                RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                 ' The English text loads first, so it stays if no Hindi row with ID 29 exists.
                 executereader("Select * from AboutVaastuH where ID=29")
                 If MyReader.Read Then
+                    RichTextBox1.Font = New Font("Shusha", 15.4, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                     RichTextBox1.Text = MyReader.Item("Intro")
                 End If
             Else

@@ -12,11 +12,11 @@ Public Class trmsOfEntrnce
                 RichTextBox1.Text = MyReader.Item("Intro")
             End If
             ' Hindi replaces the English text already loaded; if no Hindi row is read, the English
-            ' text stays but in the Shusha font.
+            ' text stays in its own font.
             If MDIParent2.lbllng.Text = "Hindi" Then
-                RichTextBox1.Font = New System.Drawing.Font("Shusha", 15.4F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
                 executereader("Select * from AboutVaastuH where ID=3")
                 If MyReader.Read Then
+                    RichTextBox1.Font = New System.Drawing.Font("Shusha", 15.4F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
                     RichTextBox1.Text = MyReader.Item("Intro")
                 End If
             Else
