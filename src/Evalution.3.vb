@@ -136,15 +136,16 @@ Partial Public Class Evalution
                 Rmdy.txtRmdy.Text = MyReader("" & txtStrngRm.Text & "Rmdy")
             End If
 
-            ' English text is loaded first and replaced only when the Hindi row exists. The Hindi
-            ' font is applied either way, so a missing RmdyH row shows English text in the Hindi
-            ' font.
+            ' English text is loaded first and replaced only when the Hindi row exists. The box
+            ' starts from its own font, and only a Hindi row that was read brings the Hindi font.
+            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
+            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
-                ' The Hindi text is stored for display in this font at 15.4 points. Other fonts
-                ' will not render it as intended.
-                Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("select * from RmdyH where ID=14")
                 If MyReader.Read = True Then
+                    ' The Hindi text is stored for display in this font at 15.4 points. Other fonts
+                    ' will not render it as intended.
+                    Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     Rmdy.txtRmdy.Text = MyReader("" & txtStrngRm.Text & "Rmdy")
                 End If
             End If
@@ -165,10 +166,12 @@ Partial Public Class Evalution
             End If
 
 
+            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
+            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
-                Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("select * from RmdyH where ID=13")
                 If MyReader.Read = True Then
+                    Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     Rmdy.txtRmdy.Text = MyReader("" & txtStdyRm.Text & "Rmdy")
                 End If
             End If
@@ -187,10 +190,12 @@ Partial Public Class Evalution
             End If
 
 
+            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
+            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
-                Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("select * from RmdyH where ID=12")
                 If MyReader.Read = True Then
+                    Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     Rmdy.txtRmdy.Text = MyReader("" & txtGstRm.Text & "Rmdy")
                 End If
             End If
@@ -209,10 +214,12 @@ Partial Public Class Evalution
             End If
 
 
+            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
+            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
-                Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("select * from RmdyH where ID=11")
                 If MyReader.Read = True Then
+                    Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     Rmdy.txtRmdy.Text = MyReader("" & txtPujaRm.Text & "Rmdy")
                 End If
             End If
@@ -230,10 +237,12 @@ Partial Public Class Evalution
                 Rmdy.txtRmdy.Text = MyReader("" & txtDrwngRm.Text & "Rmdy")
             End If
 
+            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
+            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
-                Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("select * from RmdyH where ID=10")
                 If MyReader.Read = True Then
+                    Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     Rmdy.txtRmdy.Text = MyReader("" & txtDrwngRm.Text & "Rmdy")
                 End If
             End If
@@ -251,10 +260,12 @@ Partial Public Class Evalution
             End If
 
 
+            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
+            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
-                Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("select * from RmdyH where ID=9")
                 If MyReader.Read = True Then
+                    Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     Rmdy.txtRmdy.Text = MyReader("" & txtDngRm.Text & "Rmdy")
                 End If
             End If
@@ -272,10 +283,12 @@ Partial Public Class Evalution
                 Rmdy.txtRmdy.Text = MyReader("" & txtBdRm.Text & "Rmdy")
             End If
 
+            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
+            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
-                Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("select * from RmdyH where ID=4")
                 If MyReader.Read = True Then
+                    Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     Rmdy.txtRmdy.Text = MyReader("" & txtBdRm.Text & "Rmdy")
                 End If
             End If
@@ -306,10 +319,12 @@ Partial Public Class Evalution
             End If
 
 
+            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
+            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
-                Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                 executereader("select * from RmdyH where ID=15")
                 If MyReader.Read = True Then
+                    Rmdy.txtRmdy.Font = New Font("FS HINDI", 15.4, FontStyle.Regular, GraphicsUnit.Point, 0)
                     Rmdy.txtRmdy.Text = MyReader("" & txtTlt.Text & "Rmdy")
                 End If
             End If
