@@ -101,13 +101,14 @@ Partial Public Class MDFcngNW
             Dim s2 As String = ""
             ' The plan image is drawn first at the page origin. The text below is drawn over it at
             ' fixed y positions (22 to 1053), so those numbers depend on the image layout.
+            Using fntBig As New Font(fName, fSiz + 3, FontStyle.Regular, GraphicsUnit.World), fntReg As New Font(fName, fSiz, FontStyle.Regular, GraphicsUnit.World), fntAnsi As New Font(fName, fSiz, FontStyle.Regular, GraphicsUnit.World, CType(0, Byte))
             e.Graphics.DrawImage(PictureBox2.Image, New Point(0, 0))
 
-            e.Graphics.DrawString(lName.Text, New Font(fName, fSiz + 3, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 22)
-            e.Graphics.DrawString(LAdd.Text, New Font(fName, fSiz, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 55)
-            e.Graphics.DrawString(Label3.Text, New Font(fName, fSiz, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 82)
-            e.Graphics.DrawString(lClr.Text, New Font(fName, fSiz, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 964)
-            e.Graphics.DrawString(lAbtUs.Text, New Font(fName, fSiz, FontStyle.Regular, GraphicsUnit.World, CType(0, Byte)), Brushes.Black, 46, 1000)
+            e.Graphics.DrawString(lName.Text, fntBig, Brushes.Black, 46, 22)
+            e.Graphics.DrawString(LAdd.Text, fntReg, Brushes.Black, 46, 55)
+            e.Graphics.DrawString(Label3.Text, fntReg, Brushes.Black, 46, 82)
+            e.Graphics.DrawString(lClr.Text, fntReg, Brushes.Black, 46, 964)
+            e.Graphics.DrawString(lAbtUs.Text, fntAnsi, Brushes.Black, 46, 1000)
             lline.Text = "---------------------------------------------------------------------------------------------------------------------------------------------------------------------------------------"
             ' Centres the footer by padding it with non-breaking spaces, taking a line as 190
             ' characters. The count is rounded up to even, and the loop runs lftn / 2 + 1 times.
@@ -137,9 +138,10 @@ Partial Public Class MDFcngNW
                 s2 = ChrW(160) & s2
             Next
 
-            e.Graphics.DrawString(lline.Text, New Font(fName, fSiz, FontStyle.Regular, GraphicsUnit.World, CType(0, Byte)), Brushes.Black, 46, 1012)
-            e.Graphics.DrawString(s & LFtr.Text, New Font(fName, fSiz, FontStyle.Regular, GraphicsUnit.World, CType(0, Byte)), Brushes.Black, 46, 1036)
-            e.Graphics.DrawString(s2 & lftr2.Text, New Font(fName, fSiz, FontStyle.Regular, GraphicsUnit.World, CType(0, Byte)), Brushes.Black, 46, 1053)
+            e.Graphics.DrawString(lline.Text, fntAnsi, Brushes.Black, 46, 1012)
+            e.Graphics.DrawString(s & LFtr.Text, fntAnsi, Brushes.Black, 46, 1036)
+            e.Graphics.DrawString(s2 & lftr2.Text, fntAnsi, Brushes.Black, 46, 1053)
+            End Using
 
 
         Catch ex As Exception
