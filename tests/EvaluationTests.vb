@@ -19,6 +19,14 @@ Public Class EvaluationTests
     <Fact>
     Sub DirectionScoresTheSlotFromDrPAndUpdatesTotalAndRating()
         Dim f As Evalution = Open()
+        ' A room that becomes not applicable leaves no total when it was the only one.
+        f.txtPujaRm.SelectedItem = "East"
+        f.ButtonShow.PerformClick()
+        Assert.Equal("90 %", f.TexResult.Text)
+        f.txtPujaRm.SelectedItem = "South"
+        f.ButtonShow.PerformClick()
+        Assert.Equal("", f.TexResult.Text)
+        Assert.Equal("", f.Label12.Text)
         f.txtMainGate.SelectedItem = "East"
         Assert.Equal("10 Point", f.Tex_mGate.Text)
         Assert.False(f.Button1.Visible Or f.Button11.Visible)

@@ -49,9 +49,18 @@ Public Class JobTests
         Assert.Equal("No Suggestion In Demo Version", page.TextBox4.Text)
         Assert.Empty(Messages)
 
+        ' "-" is in the table with weight 0: 4 + 8 = 12 reduces to 3.
+        page.TextBox1.Text = "4-8"
+        page.Button1.PerformClick()
+        Assert.Equal("3", page.Label9.Text)
+        Assert.Empty(Messages)
+
+        ' A character outside the table is refused, not searched for past its end.
+        page.TextBox1.Text = "4("
+        page.Button1.PerformClick()
         page.TextBox1.Text = "4#"
         page.Button1.PerformClick()
-        Assert.Equal({"You have entered special character  [ # ]"}, Messages)
+        Assert.Equal({"You have entered special character  [ ( ]", "You have entered special character  [ # ]"}, Messages)
     End Sub
 
     <Fact>

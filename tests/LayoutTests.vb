@@ -71,13 +71,17 @@ Public Class LayoutTests
                 f.btnOk.PerformClick()
                 f.cm.Text = "(MM)"
                 f.btnOk.PerformClick()
+                ' 1900 is a century year that does not divide by 400, so not a leap year.
+                f.cm.Text = "2" : f.cy.Text = "1900"
+                f.btnOk.PerformClick()
                 ' 29 February of a leap year is a real date.
                 f.cm.Text = "2" : f.cy.Text = "1980"
                 f.btnOk.PerformClick()
             End Sub)))
         Program.Forms.MDIParent2.MainGateFacingNorthToolStripMenuItem.PerformClick()
         Assert.Equal({"Name Must Be Required !", "Name Must Be Required !", "Please Fill Your Date Of Birth !",
-                      "Please Enter Valid Date First !", "Please Enter Valid Date First !", "Please Fill Your Month Of Birth !"}, Messages)
+                      "Please Enter Valid Date First !", "Please Enter Valid Date First !", "Please Fill Your Month Of Birth !",
+                      "Please Enter Valid Date First !"}, Messages)
         Assert.Equal("1", Program.Forms.MDIParent2.lCnfrm.Text)
         Assert.Equal("2", Program.Forms.MDIParent2.lblDtVlu.Text)
         Assert.True(Program.Forms.MDFcngN.Visible)
