@@ -1427,20 +1427,16 @@ Public Class MDFcngE
             ' DrawImage with a Point draws the image at its physical size taken from its
             ' resolution. The fixed label coordinates in PrintDocument1_PrintPage only line up
             ' while the resource images keep that size and resolution.
+            Using fntBig As New Drawing.Font(ftPle, Fnt + 3, FontStyle.Regular, GraphicsUnit.World), fntReg As New Drawing.Font(ftPle, Fnt, FontStyle.Regular, GraphicsUnit.World), fntAnsi As New Drawing.Font(ftPle, Fnt, FontStyle.Regular, GraphicsUnit.World, CType(0, Byte))
             e.Graphics.DrawImage(PictureBox2.Image, New Point(0, 0))
             ' The name line is three units larger than the other header lines (15.1 against 12.1).
-            e.Graphics.DrawString(lName.Text, New Drawing.Font(ftPle, Fnt + 3, _
-            FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 22)
-            e.Graphics.DrawString(LAdd.Text, New Drawing.Font(ftPle, Fnt, _
-            FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 55)
-            e.Graphics.DrawString(Label3.Text, New Drawing.Font(ftPle, Fnt, _
-            FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 82)
+            e.Graphics.DrawString(lName.Text, fntBig, Brushes.Black, 46, 22)
+            e.Graphics.DrawString(LAdd.Text, fntReg, Brushes.Black, 46, 55)
+            e.Graphics.DrawString(Label3.Text, fntReg, Brushes.Black, 46, 82)
             ' The colour text and everything below it sit at fixed y positions (964 to 1053). They
             ' do not move with the image height.
-            e.Graphics.DrawString(lClr.Text, New Drawing.Font(ftPle, Fnt, _
-            FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 964)
-            e.Graphics.DrawString(lAbtUs.Text, New Drawing.Font(ftPle, Fnt, _
-            FontStyle.Regular, GraphicsUnit.World, CType(0, Byte)), Brushes.Black, 46, 1000)
+            e.Graphics.DrawString(lClr.Text, fntReg, Brushes.Black, 46, 964)
+            e.Graphics.DrawString(lAbtUs.Text, fntAnsi, Brushes.Black, 46, 1000)
 
             ' lline sits far outside the form at 5000, 5000. Its Text only carries the rule string
             ' to DrawString and is never seen on screen.
@@ -1477,16 +1473,14 @@ Public Class MDFcngE
                 lftr22 = ChrW(160) + lftr22
             Next
 
-            e.Graphics.DrawString(lline.Text, New Drawing.Font(ftPle, Fnt, _
-            FontStyle.Regular, GraphicsUnit.World, CType(0, Byte)), Brushes.Black, 46, 1012)
+            e.Graphics.DrawString(lline.Text, fntAnsi, Brushes.Black, 46, 1012)
 
             ' LFtr and lftr2 are likewise placed outside the form. Load fills them from
             ' MDIParent2, and they are read only here.
-            e.Graphics.DrawString(lftr21 & LFtr.Text, New Drawing.Font(ftPle, Fnt, _
-            FontStyle.Regular, GraphicsUnit.World, CType(0, Byte)), Brushes.Black, 46, 1036)
+            e.Graphics.DrawString(lftr21 & LFtr.Text, fntAnsi, Brushes.Black, 46, 1036)
 
-            e.Graphics.DrawString(lftr22 & lftr2.Text, New Drawing.Font(ftPle, Fnt, _
-            FontStyle.Regular, GraphicsUnit.World, CType(0, Byte)), Brushes.Black, 46, 1053)
+            e.Graphics.DrawString(lftr22 & lftr2.Text, fntAnsi, Brushes.Black, 46, 1053)
+            End Using
 
 
         Catch ex As Exception

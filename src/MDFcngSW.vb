@@ -784,18 +784,19 @@ Public Class MDFcngSW
 
             ' Drawn unscaled at the page origin. Everything else is drawn over it, so lyout runs
             ' before the room labels.
+            Using fntBig As New Font(myFont, flt + 3, FontStyle.Regular, GraphicsUnit.World), fntReg As New Font(myFont, flt, FontStyle.Regular, GraphicsUnit.World), fntAnsi As New Font(myFont, flt, FontStyle.Regular, GraphicsUnit.World, 0)
             e.Graphics.DrawImage(PictureBox2.Image, New Point(0, 0))
 
 
-            e.Graphics.DrawString(lName.Text, New Font(myFont, flt + 3, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 22)
+            e.Graphics.DrawString(lName.Text, fntBig, Brushes.Black, 46, 22)
 
-            e.Graphics.DrawString(LAdd.Text, New Font(myFont, flt, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 55)
+            e.Graphics.DrawString(LAdd.Text, fntReg, Brushes.Black, 46, 55)
 
-            e.Graphics.DrawString(Label3.Text, New Font(myFont, flt, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 82)
+            e.Graphics.DrawString(Label3.Text, fntReg, Brushes.Black, 46, 82)
 
-            e.Graphics.DrawString(lClr.Text, New Font(myFont, flt, FontStyle.Regular, GraphicsUnit.World), Brushes.Black, 46, 964)
+            e.Graphics.DrawString(lClr.Text, fntReg, Brushes.Black, 46, 964)
 
-            e.Graphics.DrawString(lAbtUs.Text, New Font(myFont, flt, FontStyle.Regular, GraphicsUnit.World, 0), Brushes.Black, 46, 1000)
+            e.Graphics.DrawString(lAbtUs.Text, fntAnsi, Brushes.Black, 46, 1000)
             ' Dashed divider drawn at y 1012, between the about text and the footers.
             lline.Text = "---------------------------------------------------------------------------------------------------------------------------------------------------------------------------------------"
             ' Footers are centred by prefixing non-breaking spaces against a 190-character line
@@ -825,9 +826,10 @@ Public Class MDFcngSW
                 ftrPad2 = ChrW(160) & ftrPad2
             Next spac
 
-            e.Graphics.DrawString(lline.Text, New Font(myFont, flt, FontStyle.Regular, GraphicsUnit.World, 0), Brushes.Black, 46, 1012)
-            e.Graphics.DrawString(ftrPad & LFtr.Text, New Font(myFont, flt, FontStyle.Regular, GraphicsUnit.World, 0), Brushes.Black, 46, 1036)
-            e.Graphics.DrawString(ftrPad2 & lftr2.Text, New Font(myFont, flt, FontStyle.Regular, GraphicsUnit.World, 0), Brushes.Black, 46, 1053)
+            e.Graphics.DrawString(lline.Text, fntAnsi, Brushes.Black, 46, 1012)
+            e.Graphics.DrawString(ftrPad & LFtr.Text, fntAnsi, Brushes.Black, 46, 1036)
+            e.Graphics.DrawString(ftrPad2 & lftr2.Text, fntAnsi, Brushes.Black, 46, 1053)
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
