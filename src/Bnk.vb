@@ -1,6 +1,6 @@
 Public Class Bnk
     Private cnt As Integer = 1
-    Private Sub Introduction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Bnk_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' For a 1024x768 parent this gives a 984x688 form.
             Me.Height = MDIParent2.Size.Height - 80

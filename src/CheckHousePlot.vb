@@ -582,7 +582,7 @@ Public Class CheckHousePlot
     ''' The form is sized and placed inside MDIParent2's window, 80 and 40 pixels smaller, at an
     ''' offset of 19 and 64.
     ''' </summary>
-    Private Sub Check_House_Plot_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub CheckHousePlot_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.Height = MDIParent2.Size.Height - 80
             Me.Width = MDIParent2.Size.Width - 40

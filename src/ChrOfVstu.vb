@@ -1,6 +1,6 @@
 Public Class ChrOfVstu
     Dim cnt As Integer = 1
-    Private Sub Introduction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub ChrOfVstu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' Fits inside the main window; a 1024x768 parent gives a 984x688 form.
             Me.Height = MDIParent2.Size.Height - 80

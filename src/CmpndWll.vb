@@ -1,6 +1,6 @@
 Public Class CmpndWll
     Dim vlu As Integer = 1
-    Private Sub VeediShoola_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub CmpndWll_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' Sized from the main window's outer size: 1024x768 gives 984x688.

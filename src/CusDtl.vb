@@ -28,7 +28,7 @@ Public Class CusDtl
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+    Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
         Try
             ' A name of only spaces is rejected as well as an empty one.
             If txtName.Text <> "" And txtName.Text.Trim <> "" Then

@@ -7,7 +7,7 @@ Public Class EdInt
     Dim cnt As Integer = 1
 
 
-    Private Sub Introduction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub EdInt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Sizes the form to sit inside the main window; a 1024x768 parent gives 984x688.
             Me.Height = MDIParent2.Size.Height - 80

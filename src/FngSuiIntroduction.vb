@@ -1,7 +1,7 @@
 Public Class FngSuiIntroduction
     Dim cnt As Integer = 1
 
-    Private Sub Introduction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FngSuiIntroduction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
             ' These offsets fit this borderless form inside the main window's frame.

@@ -1,6 +1,6 @@
 Public Class HghtBul
     Dim cnt As Integer = 1
-    Private Sub Introduction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HghtBul_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' An 800 by 600 main window gives a 760 by 520 form.
             Me.Height = MDIParent2.Size.Height - 80

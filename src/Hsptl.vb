@@ -1,6 +1,6 @@
 Public Class Hsptl
     Dim cnt As Integer = 1
-    Private Sub Introduction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Hsptl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' A main window of 800 by 600 gives a 760 by 520 form.
             Me.Height = MDIParent2.Size.Height - 80

@@ -1152,7 +1152,7 @@ Public Class MDFcngE
     ''' Handles typing in both size boxes. Any key press first clears the shown layout, then rejects
     ''' the key when IsNumber returns False for it.
     ''' </summary>
-    Private Sub txtMobile1_KeyPress(ByVal sender As Object, _
+    Private Sub cw_KeyPress(ByVal sender As Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cw.KeyPress, ch.KeyPress
 
         Try
@@ -1268,7 +1268,7 @@ Public Class MDFcngE
     ''' The preview renders through PrintDocument1_PrintPage, so it shows the same page Print would
     ''' produce for the current lblLoc.
     ''' </summary>
-    Private Sub btnMtchng_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPPrvw.Click
+    Private Sub btnPPrvw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPPrvw.Click
         Try
             PrintPreviewDialog1.ShowDialog()
             ' The settings are copied only after the preview closes. They affect later prints, not

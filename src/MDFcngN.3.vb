@@ -136,7 +136,7 @@ Partial Public Class MDFcngN
                             Call clcltn(29)
                             lblLoc = 29
                         Else
-                            ' This reset must match the one in txtMobile1_KeyPress, so that no
+                            ' This reset must match the one in cw_KeyPress, so that no
                             ' plan, labels or print buttons remain from an earlier match.
                             PictureBox2.Image = My.Resources.Background_20Well_20House
                             ' A lblLoc of 0 marks that no plan is shown.
@@ -197,7 +197,7 @@ Partial Public Class MDFcngN
     ''' Any keystroke in the size fields, including one that is then rejected, clears the shown plan
     ''' and hides ComboBox1. This keeps a displayed plan from disagreeing with edited sizes.
     ''' </summary>
-    Private Sub txtMobile1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ch.KeyPress, cw.KeyPress
+    Private Sub cw_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ch.KeyPress, cw.KeyPress
         Try
             ComboBox1.Visible = False
             PictureBox2.Image = My.Resources.Background_20Well_20House

@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Partial Public Class MDFcngN
     Inherits System.Windows.Forms.Form
 
-    Private Sub btnMtchng_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPPrvw.Click
+    Private Sub btnPPrvw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPPrvw.Click
 
         ' Any failure here is shown in a message, like the other handlers.
         Try

@@ -4,7 +4,7 @@ Partial Public Class MDFcngN
     ''' <summary>
     ''' Any exception in this handler skips all remaining steps and shows only its message.
     ''' </summary>
-    Private Sub MDFcngE_Load(ByVal sender As System.Object, _
+    Private Sub MDFcngN_Load(ByVal sender As System.Object, _
                          ByVal e As System.EventArgs) _
                          Handles MyBase.Load
 

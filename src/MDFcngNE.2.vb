@@ -5,7 +5,7 @@ Imports Microsoft.Reporting.WinForms
 Partial Public Class MDFcngNE
     Inherits System.Windows.Forms.Form
 
-    Private Sub MDFcngE_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MDFcngNE_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             lAbtUs.Text = AbtVstu
             ' The footer text is copied once, so later changes on the main window do not show

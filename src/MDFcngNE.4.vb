@@ -139,7 +139,7 @@ Partial Public Class MDFcngNE
     ''' Shared by the width and height boxes. The display is reset before the digit check, so even a
     ''' rejected key hides the current plan and its print buttons.
     ''' </summary>
-    Private Sub txtMobile1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ch.KeyPress, cw.KeyPress
+    Private Sub cw_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ch.KeyPress, cw.KeyPress
 
         Try
             ComboBox1.Visible = False

@@ -4,7 +4,7 @@ Partial Public Class MDFcngNE 'House entry at NE location and to new priting and
 
 #Region "Sub Procedures for changes as per various parameters"
 
-    Private Sub btnMtchng_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPPrvw.Click
+    Private Sub btnPPrvw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPPrvw.Click
 
         'TO IMPLEMENT PRINTER OPTION
 

@@ -149,7 +149,7 @@ Partial Public Class MDFcngNW
 
     End Sub
 
-    Private Sub txtMobile1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ch.KeyPress, cw.KeyPress
+    Private Sub cw_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ch.KeyPress, cw.KeyPress
         Try
             ' Any key in the width or height box clears the shown map and its figures. A result is
             ' never left on screen next to dimensions it was not calculated for. This also happens

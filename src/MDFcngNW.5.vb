@@ -1,7 +1,7 @@
 Partial Public Class MDFcngNW
     Inherits System.Windows.Forms.Form
 
-    Private Sub btnMtchng_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPPrvw.Click
+    Private Sub btnPPrvw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPPrvw.Click
         Try
             PrintPreviewDialog1.ShowDialog()
             ' This runs after the preview closes, so the preview uses whatever settings

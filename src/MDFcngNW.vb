@@ -5,7 +5,7 @@ Partial Public Class MDFcngNW
     ''' Runs every step inside one Try, so the first failure shows its message and skips the
     ''' remaining steps, leaving later labels with their designer text.
     ''' </summary>
-    Private Sub MDFcngE_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MDFcngNW_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             lAbtUs.Text = AbtVstu
             LFtr.Text = MDIParent2.lblby.Text

@@ -2,7 +2,7 @@ Imports vb = Microsoft.VisualBasic
 Partial Public Class MDFcngS
     Inherits System.Windows.Forms.Form
 
-    Private Sub MDFcngE_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MDFcngS_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The about text and footer lines are copied once at load, so later changes to the
             ' main window's labels do not show here.

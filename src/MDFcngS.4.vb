@@ -154,7 +154,7 @@ Partial Public Class MDFcngS
     ''' Any key in the width or height box clears the plan on show, so a map never stays next to a
     ''' size it was not picked for.
     ''' </summary>
-    Private Sub txtMobile1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ch.KeyPress, cw.KeyPress
+    Private Sub cw_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ch.KeyPress, cw.KeyPress
         Try
             ComboBox1.Visible = False
             PictureBox2.Image = My.Resources.Background_20Well_20House

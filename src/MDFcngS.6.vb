@@ -1,7 +1,7 @@
 Partial Public Class MDFcngS
     Inherits System.Windows.Forms.Form
 
-    Private Sub btnMtchng_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPPrvw.Click
+    Private Sub btnPPrvw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPPrvw.Click
         Try
             PrintPreviewDialog1.ShowDialog()
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings

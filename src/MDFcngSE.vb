@@ -376,7 +376,7 @@ Public Class MDFcngSE
         End Try
     End Sub
 
-    Private Sub txtMobile1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ch.KeyPress, cw.KeyPress
+    Private Sub cw_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ch.KeyPress, cw.KeyPress
         Try
             ' Any key in width or height clears the shown plan and sets lblLoc to 0, so Show must
             ' be pressed again before printing is offered.
@@ -733,7 +733,7 @@ Public Class MDFcngSE
         End Try
     End Sub
 
-    Private Sub btnMtchng_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPPrvw.Click
+    Private Sub btnPPrvw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPPrvw.Click
         Try
 
             PrintPreviewDialog1.ShowDialog()

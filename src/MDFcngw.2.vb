@@ -6,7 +6,7 @@ Partial Public Class MDFcngw
     ''' Sizes the form to fill MDIParent2 and fills the texts, then looks up the colours for the
     ''' value shown in MDIParent2.lblDtVlu.
     ''' </summary>
-    Private Sub MDFcngE_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MDFcngw_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.lAbtUs.Text = AbtVstu
             LFtr.Text = MDIParent2.lblby.Text

@@ -188,7 +188,7 @@ Partial Public Class MDFcngw
     ''' Every key pressed in a size box first clears the shown plan and hides ComboBox1, even a key
     ''' that is refused below. A fresh search is then needed.
     ''' </summary>
-    Private Sub txtMobile1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ch.KeyPress, cw.KeyPress
+    Private Sub cw_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ch.KeyPress, cw.KeyPress
         Try
 
             ComboBox1.Visible = False

@@ -3,7 +3,7 @@ Partial Public Class MDFcngw
 
 #Region " CODE FOR PRINT BUTTONS "
 
-    Private Sub btnMtchng_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPPrvw.Click
+    Private Sub btnPPrvw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPPrvw.Click
         Try
             PrintPreviewDialog1.ShowDialog()
             ' The settings are copied after the preview closes, so they apply to later previews

@@ -1,6 +1,6 @@
 Public Class OvrHdTnk
     Dim cnt As Integer = 1
-    Private Sub Introduction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub OvrHdTnk_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' A 1024x768 parent gives a 984x688 form, offset 19 right and 64 down from the
             ' parent's corner.

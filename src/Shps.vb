@@ -8,7 +8,7 @@ Public Class Shps
     ''' Set only in Load; every query depends on it.
     ''' </summary>
     Dim tblNme As String
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNxt.Click
+    Private Sub BtnNxt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNxt.Click
         Try
             ' The counter moves before the page is loaded; if the query throws, it is moved back
             ' so it still matches the previous text and images.
@@ -63,7 +63,7 @@ Public Class Shps
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrv.Click
+    Private Sub BtnPrv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrv.Click
         Try
             vlu = vlu - 1
             If vlu = 5 Then
@@ -113,7 +113,7 @@ Public Class Shps
 
     End Sub
 
-    Private Sub VeediShoola_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Shps_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' Size and position follow the parent window and are set once, at load.

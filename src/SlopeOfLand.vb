@@ -10,7 +10,7 @@ Public Class SlopeOfLand
     Dim vlu As Integer = 1
     Dim g As Integer = 1
     Dim tblNme As String
-    Private Sub EffectsOfCorner_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SlopeOfLand_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.Height = MDIParent2.Size.Height - 80
             Me.Width = MDIParent2.Size.Width - 40

@@ -1,6 +1,6 @@
 Public Class SoilSlctn
     Dim cnt As Integer = 1
-    Private Sub Introduction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SoilSlctn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Sizes the form to fit inside MDIParent2, so a 1024 by 768 parent gives a 984 by 688
             ' form.

@@ -12,7 +12,7 @@ Public Class WllBr
     Dim tblNme As String
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNxt.Click
+    Private Sub BtnNxt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNxt.Click
         Try
 
             ' The counter moves before the branches, so each branch draws the page being moved to.
@@ -57,7 +57,7 @@ Public Class WllBr
     End Sub
 
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrv.Click
+    Private Sub BtnPrv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrv.Click
         Try
 
 
@@ -97,7 +97,7 @@ Public Class WllBr
     End Sub
 
 
-    Private Sub VeediShoola_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub WllBr_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.Height = MDIParent2.Size.Height - 80
             Me.Width = MDIParent2.Size.Width - 40

@@ -1,6 +1,6 @@
 Public Class trmsOfEntrnce
     Dim cnt As Integer = 1
-    Private Sub Introduction_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub trmsOfEntrnce_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Sized and placed from MDIParent2's bounds so the page sits inside it.
             Me.Height = MDIParent2.Size.Height - 80
