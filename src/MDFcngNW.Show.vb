@@ -15,7 +15,7 @@ Partial Public Class MDFcngNW
                         ' are exclusive: width 12 or 24 fails this branch. VB's And does not
                         ' short-circuit, so every CType runs. Non-numeric width or height throws
                         ' and is reported by the Catch below.
-                        If CType(cw.Text, Integer) > 12 And CType(cw.Text, Integer) < 24 And CType(ch.Text, Integer) > 25 And CType(ch.Text, Integer) < 37 And CType(cbBdRm.Text, String) = "1" Then
+                        If CType(cw.Text, Integer) > 12 And CType(cw.Text, Integer) < 24 And CType(ch.Text, Integer) > 25 And CType(ch.Text, Integer) < 37 And cbBdRm.Text = "1" Then
                             Call SImz(1)
                             Call clcltn(1)
                             lblLoc = 1
@@ -23,58 +23,58 @@ Partial Public Class MDFcngNW
                             Call SImz(2)
                             Call clcltn(2)
                             lblLoc = 2
-                        ElseIf CType(cw.Text, Integer) > 20 And CType(cw.Text, Integer) < 32 And CType(ch.Text, Integer) > 34 And CType(ch.Text, Integer) < 46 And CType(cbBdRm.Text, String) = "2" Then
+                        ElseIf CType(cw.Text, Integer) > 20 And CType(cw.Text, Integer) < 32 And CType(ch.Text, Integer) > 34 And CType(ch.Text, Integer) < 46 And cbBdRm.Text = "2" Then
                             Call SImz(3)
                             Call clcltn(3)
                             lblLoc = 3
-                        ElseIf CType(cw.Text, Integer) > 25 And CType(cw.Text, Integer) < 37 And CType(ch.Text, Integer) > 43 And CType(ch.Text, Integer) < 55 And CType(cbBdRm.Text, String) = "3" Then
+                        ElseIf CType(cw.Text, Integer) > 25 And CType(cw.Text, Integer) < 37 And CType(ch.Text, Integer) > 43 And CType(ch.Text, Integer) < 55 And cbBdRm.Text = "3" Then
                             Call SImz(4)
                             Call clcltn(4)
                             lblLoc = 4
-                        ElseIf CType(cw.Text, Integer) > 29 And CType(cw.Text, Integer) < 41 And CType(ch.Text, Integer) > 58 And CType(ch.Text, Integer) < 70 And CType(cbBdRm.Text, String) = "4" Then
+                        ElseIf CType(cw.Text, Integer) > 29 And CType(cw.Text, Integer) < 41 And CType(ch.Text, Integer) > 58 And CType(ch.Text, Integer) < 70 And cbBdRm.Text = "4" Then
                             Call SImz(5)
                             Call clcltn(5)
                             lblLoc = 5
-                        ElseIf CType(cw.Text, Integer) > 32 And CType(cw.Text, Integer) < 44 And CType(ch.Text, Integer) > 62 And CType(ch.Text, Integer) < 74 And CType(cbBdRm.Text, String) = "4" Then
+                        ElseIf CType(cw.Text, Integer) > 32 And CType(cw.Text, Integer) < 44 And CType(ch.Text, Integer) > 62 And CType(ch.Text, Integer) < 74 And cbBdRm.Text = "4" Then
                             Call SImz(6)
                             Call clcltn(6)
                             lblLoc = 6
-                        ElseIf CType(cw.Text, Integer) > 34 And CType(cw.Text, Integer) < 49 And CType(ch.Text, Integer) > 58 And CType(ch.Text, Integer) < 76 And CType(cbBdRm.Text, String) = "4" Then
+                        ElseIf CType(cw.Text, Integer) > 34 And CType(cw.Text, Integer) < 49 And CType(ch.Text, Integer) > 58 And CType(ch.Text, Integer) < 76 And cbBdRm.Text = "4" Then
                             Call SImz(7)
                             Call clcltn(7)
                             lblLoc = 7
-                        ElseIf CType(cw.Text, Integer) > 29 And CType(cw.Text, Integer) < 41 And CType(ch.Text, Integer) > 22 And CType(ch.Text, Integer) < 34 And CType(cbBdRm.Text, String) = "1" Then
+                        ElseIf CType(cw.Text, Integer) > 29 And CType(cw.Text, Integer) < 41 And CType(ch.Text, Integer) > 22 And CType(ch.Text, Integer) < 34 And cbBdRm.Text = "1" Then
                             Call SImz(8)
                             Call clcltn(8)
                             lblLoc = 8
-                        ElseIf CType(cw.Text, Integer) > 26 And CType(cw.Text, Integer) < 44 And CType(ch.Text, Integer) > 26 And CType(ch.Text, Integer) < 44 And CType(cbBdRm.Text, String) = "1" Then
+                        ElseIf CType(cw.Text, Integer) > 26 And CType(cw.Text, Integer) < 44 And CType(ch.Text, Integer) > 26 And CType(ch.Text, Integer) < 44 And cbBdRm.Text = "1" Then
                             Call SImz(9)
                             Call clcltn(9)
                             lblLoc = 9
-                        ElseIf CType(cw.Text, Integer) > 38 And CType(cw.Text, Integer) < 56 And CType(ch.Text, Integer) > 23 And CType(ch.Text, Integer) < 40 And CType(cbBdRm.Text, String) = "1" Then
+                        ElseIf CType(cw.Text, Integer) > 38 And CType(cw.Text, Integer) < 56 And CType(ch.Text, Integer) > 23 And CType(ch.Text, Integer) < 40 And cbBdRm.Text = "1" Then
                             Call SImz(11)
                             Call clcltn(11)
                             lblLoc = 11
 
-                        ElseIf CType(cw.Text, Integer) > 25 And CType(cw.Text, Integer) < 37 And CType(ch.Text, Integer) > 40 And CType(ch.Text, Integer) < 52 And CType(cbBdRm.Text, String) = "1" Then
+                        ElseIf CType(cw.Text, Integer) > 25 And CType(cw.Text, Integer) < 37 And CType(ch.Text, Integer) > 40 And CType(ch.Text, Integer) < 52 And cbBdRm.Text = "1" Then
                             Call SImz(13)
                             Call clcltn(13)
                             lblLoc = 13
-                        ElseIf CType(cw.Text, Integer) > 56 And CType(cw.Text, Integer) < 67 And CType(ch.Text, Integer) > 37 And CType(ch.Text, Integer) < 49 And CType(cbBdRm.Text, String) = "2" Then
+                        ElseIf CType(cw.Text, Integer) > 56 And CType(cw.Text, Integer) < 67 And CType(ch.Text, Integer) > 37 And CType(ch.Text, Integer) < 49 And cbBdRm.Text = "2" Then
                             Call SImz(14)
                             Call clcltn(14)
                             lblLoc = 14
 
-                        ElseIf CType(cw.Text, Integer) > 37 And CType(cw.Text, Integer) < 49 And CType(ch.Text, Integer) > 54 And CType(ch.Text, Integer) < 66 And CType(cbBdRm.Text, String) = "1" Then
+                        ElseIf CType(cw.Text, Integer) > 37 And CType(cw.Text, Integer) < 49 And CType(ch.Text, Integer) > 54 And CType(ch.Text, Integer) < 66 And cbBdRm.Text = "1" Then
                             Call SImz(15)
                             Call clcltn(15)
                             lblLoc = 15
 
-                        ElseIf CType(cw.Text, Integer) > 30 And CType(cw.Text, Integer) < 42 And CType(ch.Text, Integer) > 17 And CType(ch.Text, Integer) < 29 And CType(cbBdRm.Text, String) = "1" Then
+                        ElseIf CType(cw.Text, Integer) > 30 And CType(cw.Text, Integer) < 42 And CType(ch.Text, Integer) > 17 And CType(ch.Text, Integer) < 29 And cbBdRm.Text = "1" Then
                             Call SImz(16)
                             Call clcltn(16)
                             lblLoc = 16
-                        ElseIf CType(cw.Text, Integer) > 16 And CType(cw.Text, Integer) < 28 And CType(ch.Text, Integer) > 30 And CType(ch.Text, Integer) < 42 And CType(cbBdRm.Text, String) = "1" Then
+                        ElseIf CType(cw.Text, Integer) > 16 And CType(cw.Text, Integer) < 28 And CType(ch.Text, Integer) > 30 And CType(ch.Text, Integer) < 42 And cbBdRm.Text = "1" Then
                             Call SImz(17)
                             Call clcltn(17)
                             lblLoc = 17

@@ -1,4 +1,4 @@
-''' <summary>The jobs that no other issue's tests cover: New, a paged page, the numerology check and About.</summary>
+''' <summary>The jobs that no other test class covers: New, a paged page, the numerology check and About.</summary>
 Public Class JobTests
     Implements IDisposable
 
