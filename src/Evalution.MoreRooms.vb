@@ -1,7 +1,5 @@
 Partial Public Class Evalution
     Inherits System.Windows.Forms.Form
-    ''' <summary>The remedy box's own font, kept before a Hindi remedy first changes it.</summary>
-    Private Shared rmdyFont As Font
 
     Private Sub txtBdRm4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBdRm4.SelectedIndexChanged
         Try
@@ -198,8 +196,6 @@ Partial Public Class Evalution
 
             ' The box starts from its own font. The English text is loaded first and then replaced
             ' by the Hindi row, which brings the Hindi font; without that row the English text stays.
-            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
-            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
                 executereader("select * from RmdyH where ID=8")
                 If MyReader.Read = True Then
@@ -235,8 +231,6 @@ Partial Public Class Evalution
             If MyReader.Read = True Then
                 Rmdy.txtRmdy.Text = MyReader("" & txtKtn2.Text & "Rmdy")
             End If
-            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
-            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
                 executereader("select * from RmdyH where ID=3")
                 If MyReader.Read = True Then
@@ -262,8 +256,6 @@ Partial Public Class Evalution
             If MyReader.Read = True Then
                 Rmdy.txtRmdy.Text = MyReader("" & txtBdRm2.Text & "Rmdy")
             End If
-            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
-            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
                 executereader("select * from RmdyH where ID=5")
                 If MyReader.Read = True Then
@@ -288,8 +280,6 @@ Partial Public Class Evalution
             If MyReader.Read = True Then
                 Rmdy.txtRmdy.Text = MyReader("" & txtBdRm3.Text & "Rmdy")
             End If
-            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
-            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
                 executereader("select * from RmdyH where ID=6")
                 If MyReader.Read = True Then
@@ -314,8 +304,6 @@ Partial Public Class Evalution
             If MyReader.Read = True Then
                 Rmdy.txtRmdy.Text = MyReader("" & txtBdRm4.Text & "Rmdy")
             End If
-            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
-            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
                 executereader("select * from RmdyH where ID=7")
                 If MyReader.Read = True Then
@@ -340,8 +328,6 @@ Partial Public Class Evalution
             If MyReader.Read = True Then
                 Rmdy.txtRmdy.Text = MyReader("" & txtTlt2.Text & "Rmdy")
             End If
-            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
-            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
                 executereader("select * from RmdyH where ID=16")
                 If MyReader.Read = True Then
@@ -366,8 +352,6 @@ Partial Public Class Evalution
             If MyReader.Read = True Then
                 Rmdy.txtRmdy.Text = MyReader("" & txtTlt3.Text & "Rmdy")
             End If
-            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
-            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
                 executereader("select * from RmdyH where ID=17")
                 If MyReader.Read = True Then
@@ -392,8 +376,6 @@ Partial Public Class Evalution
             If MyReader.Read = True Then
                 Rmdy.txtRmdy.Text = MyReader("" & txtTlt4.Text & "Rmdy")
             End If
-            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
-            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
                 executereader("select * from RmdyH where ID=18")
                 If MyReader.Read = True Then

@@ -138,8 +138,6 @@ Partial Public Class Evalution
 
             ' English text is loaded first and replaced only when the Hindi row exists. The box
             ' starts from its own font, and only a Hindi row that was read brings the Hindi font.
-            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
-            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
                 executereader("select * from RmdyH where ID=14")
                 If MyReader.Read = True Then
@@ -166,8 +164,6 @@ Partial Public Class Evalution
             End If
 
 
-            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
-            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
                 executereader("select * from RmdyH where ID=13")
                 If MyReader.Read = True Then
@@ -190,8 +186,6 @@ Partial Public Class Evalution
             End If
 
 
-            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
-            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
                 executereader("select * from RmdyH where ID=12")
                 If MyReader.Read = True Then
@@ -214,8 +208,6 @@ Partial Public Class Evalution
             End If
 
 
-            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
-            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
                 executereader("select * from RmdyH where ID=11")
                 If MyReader.Read = True Then
@@ -237,8 +229,6 @@ Partial Public Class Evalution
                 Rmdy.txtRmdy.Text = MyReader("" & txtDrwngRm.Text & "Rmdy")
             End If
 
-            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
-            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
                 executereader("select * from RmdyH where ID=10")
                 If MyReader.Read = True Then
@@ -260,8 +250,6 @@ Partial Public Class Evalution
             End If
 
 
-            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
-            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
                 executereader("select * from RmdyH where ID=9")
                 If MyReader.Read = True Then
@@ -283,8 +271,6 @@ Partial Public Class Evalution
                 Rmdy.txtRmdy.Text = MyReader("" & txtBdRm.Text & "Rmdy")
             End If
 
-            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
-            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
                 executereader("select * from RmdyH where ID=4")
                 If MyReader.Read = True Then
@@ -319,8 +305,6 @@ Partial Public Class Evalution
             End If
 
 
-            If rmdyFont Is Nothing Then rmdyFont = Rmdy.txtRmdy.Font
-            Rmdy.txtRmdy.Font = rmdyFont
             If MDIParent2.lbllng.Text = "Hindi" Then
                 executereader("select * from RmdyH where ID=15")
                 If MyReader.Read = True Then
